@@ -1,0 +1,6 @@
+Partial Class databaseDataSet
+    Partial Public Class PraticheDataTable
+
+    End Class
+
+End Class
