@@ -163,10 +163,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Public, so any code holding a reference to this form can read or replace it, and every later
-    ''' use sees the replacement. It stays Nothing until something assigns it, and code reading it
-    ''' earlier gets Nothing, not an empty string.
+    ''' use sees the replacement. Built once when the form is created, as Diario's; database.mdb
+    ''' must sit in the executable's folder.
     ''' </summary>
-    Public ConnString As String           'Dichiaro la variabile ConString
+    Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & Application.StartupPath & "\database.mdb;Persist Security Info=False;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"           'Dichiaro la variabile ConString
 
     ''' <summary>
     ''' Dim at class level makes this field Private, so only code inside Form1 can reach it,

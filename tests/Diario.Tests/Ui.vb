@@ -1,0 +1,71 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Drives the program's forms as a user would: answers its message boxes and reads its database.</summary>
+Public Module Ui
+    Private ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>Caption and text of each message box shown, in order.</summary>
+    Public ReadOnly Shown As New List(Of String)
+    Private WithEvents Watcher As System.Windows.Forms.Timer
+
+    ''' <summary>The shipped, empty database, copied where the program looks for it.</summary>
+    Public Sub FreshDatabase()
+        Dim target As String = Path.Combine(Application.StartupPath, "database.mdb")
+        File.Delete(target)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "shipped.mdb"), target)
+        Answers.Clear()
+        Shown.Clear()
+    End Sub
+
+    ''' <summary>The answers to the next message boxes; any further box is answered No.</summary>
+    Public Sub Answer(ParamArray results() As DialogResult)
+        For Each r As DialogResult In results
+            Answers.Enqueue(r)
+        Next
+        If Watcher Is Nothing Then
+            Watcher = New System.Windows.Forms.Timer With {.Interval = 30}
+            Watcher.Start()
+        End If
+    End Sub
+
+    Private Sub Watcher_Tick(sender As Object, e As EventArgs) Handles Watcher.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then
+                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Shown.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.No)
+            End If
+        Next
+    End Sub
+
+    Public Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>A click on a cell, raised through the grid's own event.</summary>
+    Public Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
+        grid.CurrentCell = grid(column, row)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>Rows of a query on the program's database, as the SQLite file holds them.</summary>
+    Public Function Query(sql As String) As DataTable
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(Application.StartupPath, "database.mdb"))
+            Dim table As New DataTable()
+            Using da As New SqliteDataAdapter(sql, cn)
+                da.Fill(table)
+            End Using
+            Return table
+        End Using
+    End Function
+
+    ''' <summary>The values of one grid column, as shown.</summary>
+    Public Function Column(grid As DataGridView, index As Integer) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToList()
+    End Function
+End Module
