@@ -9,7 +9,7 @@ Partial Public Class Form1
     Public Property Cancel As Boolean
 
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TabControl2.Visible = False
         Panel6.Visible = False
         Panel7.Visible = False
@@ -90,7 +90,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Dim Risposta3
         ' A value of 1 ends the program at once with no confirmation prompt.

@@ -163,6 +163,7 @@ Partial Public Class Form1
             C12.Checked = False
             C13.Checked = False
             C14.Checked = False
+            C15.Checked = False
 
             ReportViewer1.Visible = True
 
@@ -230,6 +231,7 @@ Partial Public Class Form1
             C11.Checked = False
             C12.Checked = False
             C14.Checked = False
+            C15.Checked = False
 
             ReportViewer1.Visible = True
             ReportViewer1.RefreshReport()
@@ -270,6 +272,7 @@ Partial Public Class Form1
             C11.Checked = False
             C13.Checked = False
             C14.Checked = False
+            C15.Checked = False
 
             ReportViewer1.Visible = True
 
@@ -305,6 +308,7 @@ Partial Public Class Form1
             C11.Checked = False
             C13.Checked = False
             C12.Checked = False
+            C15.Checked = False
             ReportViewer1.Visible = True
 
             Dim dbLocale As New OleDbConnection(ConnString)

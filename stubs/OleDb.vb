@@ -256,41 +256,56 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    ''' <summary>
+    ''' The rows are read at once and the SQLite statement is closed, so a reader the forms leave
+    ''' open holds no lock on the file, as with Jet.
+    ''' </summary>
     Public Class OleDbDataReader
-        Private ReadOnly Inner As SqliteDataReader
+        Private ReadOnly Names As New List(Of String)
+        Private ReadOnly Rows As New List(Of Object())
+        Private Position As Integer = -1
 
         Friend Sub New(ByVal reader As SqliteDataReader)
-            Inner = reader
+            Using reader
+                For i As Integer = 0 To reader.FieldCount - 1
+                    Names.Add(reader.GetName(i))
+                Next
+                Do While reader.Read()
+                    Dim values(reader.FieldCount - 1) As Object
+                    reader.GetValues(values)
+                    Rows.Add(values)
+                Loop
+            End Using
         End Sub
 
         Public Function Read() As Boolean
-            Return Inner.Read()
+            Position += 1
+            Return Position < Rows.Count
         End Function
 
         Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
-                Return Inner.GetValue(ordinal)
+                Return Rows(Position)(ordinal)
             End Get
         End Property
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object
             Get
-                Return Inner.GetValue(Inner.GetOrdinal(name))
+                Return Rows(Position)(Names.FindIndex(Function(n) String.Equals(n, name, StringComparison.OrdinalIgnoreCase)))
             End Get
         End Property
 
         Public Function GetValue(ByVal ordinal As Integer) As Object
-            Return Inner.GetValue(ordinal)
+            Return Item(ordinal)
         End Function
 
         Public ReadOnly Property HasRows As Boolean
             Get
-                Return Inner.HasRows
+                Return Rows.Count > 0
             End Get
         End Property
 
         Public Sub Close()
-            Inner.Close()
         End Sub
     End Class
 

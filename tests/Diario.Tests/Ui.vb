@@ -69,3 +69,27 @@ Public Module Ui
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToList()
     End Function
 End Module
+
+Public Module Seed
+    ''' <summary>Runs statements on the program's database, to lay out a test's data.</summary>
+    Public Sub Execute(ParamArray statements() As String)
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(Application.StartupPath, "database.mdb"))
+            cn.Open()
+            For Each sql As String In statements
+                Using cmd As New SqliteCommand(sql, cn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>A date as the database stores it.</summary>
+    Public Function Stored(d As Date) As String
+        Return "'" & d.ToString("yyyy-MM-dd 00:00:00") & "'"
+    End Function
+
+    ''' <summary>Raises a protected event method of a control, such as OnLostFocus.</summary>
+    Public Sub Raise(target As Control, method As String)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    End Sub
+End Module
