@@ -20,12 +20,12 @@ Partial Public Class Form1
         Dim data As String
         Dim RispostaAggiornamento As String
 
-        If (L10.Text = "" Or Cbo5.Text = "" Or M2.Text = "") And Cmd2.Text = "Inserisci" Then
+        If L10.Text <> "" And Cmd2.Text = "Inserisci" Then
             eRROREdUPLICAZIONECANCELLAZIONE()
         End If
         ' This check applies in every mode, including update and delete. GoTo 1 leaves through the
         ' label at the end of the Sub without touching the database.
-        If L10.Text = "" Or Cbo5.Text = "" Or M2.Text = "" Then
+        If L10.Text = "" Or Cbo5.Text = "" Or Not M2.MaskCompleted Then
             MsgBox("ERRORE- ALCUNI CAMPI NON SONO STATI INSERITI ! ", MsgBoxStyle.Exclamation, "ERRORE.........")
             GoTo 1
         End If
@@ -281,7 +281,7 @@ Partial Public Class Form1
             C23.Checked = False
             C24.Checked = False
             C25.Checked = False
-            C23.Checked = False
+            C26.Checked = False
 
             Dim Conn As New OleDbConnection(ConnString)
             Dim adoCommand As OleDbDataAdapter
@@ -389,7 +389,7 @@ Partial Public Class Form1
         C24.Checked = False
         C25.Checked = False
 
-        C23.Checked = False
+        C26.Checked = False
 
 
     End Sub
@@ -410,7 +410,7 @@ Partial Public Class Form1
             C23.Checked = False
             C24.Checked = False
             C25.Checked = False
-            C23.Checked = False
+            C26.Checked = False
 
             Dim Conn As New OleDbConnection(ConnString)
             Dim adoCommand As OleDbDataAdapter
@@ -542,6 +542,7 @@ Partial Public Class Form1
         ' Only the first matching row is read, and L16 gets ID and L18 gets CODICE. If nothing
         ' matches, reading reader(0) raises an exception.
         mysql = "SELECT ID , COGNOME,CODICE FROM ANAGRAFEP WHERE COGNOME LIKE ?"
+        If Cbo6.Text = "S" Then mysql = "SELECT ID ,DENOMINAZIONE,CODICE FROM ANAGRAFES WHERE DENOMINAZIONE LIKE ?"
         cmd = New OleDbCommand(mysql, Conn)
         cmd.Parameters.AddWithValue("@COGNOME", Cbo7.Text)
 
@@ -561,9 +562,9 @@ Partial Public Class Form1
     End Sub
     Private Sub Cbo7_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Cbo7.SelectedIndexChanged
 
-        ' The surname lookup only applies to type "P". For "S", selecting an entry fills no key
-        ' here.
-        If Cbo7.Text <> "" And Cbo6.Text = "P" Then
+        ' The lookup follows Cbo6: "P" searches ANAGRAFEP by COGNOME, and "S" searches ANAGRAFES
+        ' by DENOMINAZIONE.
+        If Cbo7.Text <> "" And (Cbo6.Text = "P" Or Cbo6.Text = "S") Then
             Call RicercaSOGGETTOdepositario()
 
         End If

@@ -15,7 +15,7 @@ Partial Public Class Form1
 
         ' The empty end date is replaced with the placeholder before any branch runs, so every
         ' later test of M4 sees "00/00/0000" rather than an empty string.
-        If M4.Text = "" Then
+        If Not M4.MaskCompleted Then
             M4.Text = "00/00/0000"
         End If
 
@@ -23,14 +23,14 @@ Partial Public Class Form1
         today = Date.Now
         Dim ggx As String
         ggx = today.ToShortDateString
-        ' This runs only when L16 is filled and Cmd1 is in insert mode. The validation below still
+        ' This runs only when L16 is filled and Cmd3 is in insert mode. The validation below still
         ' runs after the call returns.
-        If L16.Text <> "" And Cmd1.Text = "Inserisci" Then
+        If L16.Text <> "" And Cmd3.Text = "Inserisci" Then
             ERROREdUPLICAZIONEDEPOSITARIO()
         End If
         ' L16, Cbo7 and M3 are required for every operation, including delete, even though delete
         ' uses only L17.
-        If L16.Text = "" Or Cbo7.Text = "" Or M3.Text = "" Then
+        If L16.Text = "" Or Cbo7.Text = "" Or Not M3.MaskCompleted Then
             MsgBox("ERRORE- ALCUNI CAMPI NON SONO STATI INSERITI ! ", MsgBoxStyle.Exclamation, "ERRORE.........")
         Else
             ' The button caption selects the operation and must match "Inserisci", "Aggiorna" or
@@ -43,7 +43,7 @@ Partial Public Class Form1
                     Exit Sub
                 End If
                 If mongc = vbYes Then
-                    If M4.Text = "" Then
+                    If Not M4.MaskCompleted Then
                         M4.Text = "00/00/0000"
                     End If
                     ' CESSATO is derived from the end date: the placeholder "00/00/0000" (no end
@@ -99,7 +99,7 @@ Partial Public Class Form1
                     Else
                         cessato = "N"
                     End If
-                    If M4.Text = "" Then
+                    If Not M4.MaskCompleted Then
                         M4.Text = "00/00/0000"
                     End If
                     sStringa = "Update DEPOSITARIO SET  ID_SOGG=?,TIPO=?,SOGGETTO=?,CODICE=?,DAL=?, AL=?, AGG=?,CESSATO=?  WHERE ID LIKE ? ;"
@@ -462,9 +462,9 @@ Partial Public Class Form1
         ' "S" loads through CaricaSoggettoSocieta and "P" through CaricaSoggetto; any other text
         ' changes nothing.
         If Cbo8.Text = "S" Then
-            DataGridView3.CancelEdit()
-            DataGridView3.Columns.Clear()
-            DataGridView3.DataSource = Nothing
+            DataGridView4.CancelEdit()
+            DataGridView4.Columns.Clear()
+            DataGridView4.DataSource = Nothing
             CaricaSoggettoSocieta()
             Panel4.Visible = True
         End If

@@ -35,7 +35,7 @@ Partial Public Class Form1
 
         ' ID_SOGGETTO, name and expiry are required for every action, delete included. The tax
         ' code in L21 may be empty.
-        If L19.Text = "" Or Cbo9.Text = "" Or M5.Text = "" Then
+        If L19.Text = "" Or Cbo9.Text = "" Or Not M5.MaskCompleted Then
             MsgBox("ERRORE- ALCUNI CAMPI NON SONO STATI INSERITI ! ", MsgBoxStyle.Exclamation, "ERRORE.........")
         Else
 

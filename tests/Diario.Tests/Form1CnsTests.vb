@@ -4,26 +4,12 @@ Imports Diario
 Public Class Form1CnsTests
     Private Shared ReadOnly Today As Date = Date.Today
 
-    ''' <summary>Three persons; ROSSI and VERDI hold cards, 7 is in the pool of free numbers.</summary>
-    Friend Shared Function Open() As Diario.Form1
-        FreshDatabase()
-        Execute("INSERT INTO ANAGRAFEP (ID, Cognome, Codice, Gestito, Tipo) VALUES (1, 'ROSSI MARIO', 'RSSMRA70A01H501U', 'S', 'P'), (2, 'BIANCHI LUCA', 'BNCLCU80A01F205X', 'S', 'P'), (3, 'VERDI ANNA', 'VRDNNA75A41L219K', 'N', 'P')",
-                "INSERT INTO Carta (NCarta, Nominativo, Scadenza, Gestito, ID_Soggetto) VALUES (12, 'ROSSI MARIO', " & Stored(Today.AddDays(30)) & ", 'S', 1), (5, 'VERDI ANNA', " & Stored(Today.AddDays(-3)) & ", 'N', 3), (9, 'NERI PAOLO', " & Stored(Today.AddDays(-10)) & ", 'S', 4)",
-                "INSERT INTO ProgrCarta (N) VALUES (7)")
-        Dim f As New Diario.Form1()
-        f.Show()
-        Pump()
-        Return f
+    ''' <summary>ROSSI and VERDI hold cards, NERI's has expired, and 7 is in the pool of free numbers.</summary>
+    Private Shared Function Open() As Diario.Form1
+        Return OpenForm1("INSERT INTO Carta (NCarta, Nominativo, Scadenza, Gestito, ID_Soggetto) VALUES (12, 'ROSSI MARIO', " & Stored(Today.AddDays(30)) & ", 'S', 1), (5, 'VERDI ANNA', " & Stored(Today.AddDays(-3)) & ", 'N', 3), (9, 'NERI PAOLO', " & Stored(Today.AddDays(-10)) & ", 'S', 4)",
+                         "INSERT INTO ProgrCarta (N) VALUES (7)")
     End Function
 
-    Private Shared Function Cards(sql As String) As List(Of String)
-        Return Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) If(TypeOf v Is Date, CDate(v).ToString("dd/MM/yyyy"), CStr(v))))).ToList()
-    End Function
-
-    Friend Shared Function Report(viewer As Microsoft.Reporting.WinForms.ReportViewer, column As String) As List(Of String)
-        Dim rows As DataTable = viewer.Controls.OfType(Of DataGridView).Single().DataSource
-        Return rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(column))).ToList()
-    End Function
 
     <Fact>
     Public Sub StartShowsStatusAndAsksBeforeClosing()
@@ -81,7 +67,7 @@ Public Class Form1CnsTests
             f.M1.Text = Today.AddYears(3).ToString("dd/MM/yyyy")
             Answer(DialogResult.Yes, DialogResult.OK)
             f.Cmd1.PerformClick()
-            Assert.Contains("13|BIANCHI LUCA|" & Today.AddYears(3).ToString("dd/MM/yyyy") & "|S|2", Cards("SELECT NCarta, Nominativo, Scadenza, Gestito, ID_Soggetto FROM Carta"))
+            Assert.Contains("13|BIANCHI LUCA|" & Today.AddYears(3).ToString("dd/MM/yyyy") & "|S|2", Rows("SELECT NCarta, Nominativo, Scadenza, Gestito, ID_Soggetto FROM Carta"))
             Assert.False(f.Panel1.Visible)
             Assert.Equal(4, f.DataGridView1.Rows.Count)
         End Using
@@ -137,7 +123,7 @@ Public Class Form1CnsTests
             f.Cbo2.Text = "S"
             Answer(DialogResult.Yes, DialogResult.OK)
             f.Cmd1.PerformClick()
-            Assert.Contains("7|VERDI ANNA|S|3", Cards("SELECT NCarta, Nominativo, Gestito, ID_Soggetto FROM Carta"))
+            Assert.Contains("7|VERDI ANNA|S|3", Rows("SELECT NCarta, Nominativo, Gestito, ID_Soggetto FROM Carta"))
             Assert.Empty(Query("SELECT * FROM ProgrCarta").Rows)
         End Using
     End Sub
@@ -151,8 +137,8 @@ Public Class Form1CnsTests
             ClickCell(f.DataGridView1, 2, 0)
             Answer(DialogResult.Yes, DialogResult.OK)
             f.Cmd1.PerformClick()
-            Assert.Equal({"5", "9"}, Cards("SELECT NCarta FROM Carta ORDER BY NCarta"))
-            Assert.Equal({"7", "12"}, Cards("SELECT N FROM ProgrCarta ORDER BY N"))
+            Assert.Equal({"5", "9"}, Rows("SELECT NCarta FROM Carta ORDER BY NCarta"))
+            Assert.Equal({"7", "12"}, Rows("SELECT N FROM ProgrCarta ORDER BY N"))
             f.C7.Checked = True
             f.C10.Checked = True
             Assert.Equal({"7", "12"}, f.Cbo3.Items.Cast(Of Object).Select(Function(o) CStr(o)))

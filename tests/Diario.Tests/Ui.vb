@@ -93,3 +93,32 @@ Public Module Seed
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
     End Sub
 End Module
+
+Public Module Office
+    ''' <summary>
+    ''' Form1 opened on the shipped database holding three persons (ROSSI MARIO 1, BIANCHI LUCA 2,
+    ''' VERDI ANNA 3) and two companies (ALFA SRL 1 represented by ROSSI, BETA SPA 2), then the given
+    ''' statements.
+    ''' </summary>
+    Public Function OpenForm1(ParamArray statements() As String) As Global.Diario.Form1
+        FreshDatabase()
+        Execute("INSERT INTO ANAGRAFEP (ID, Cognome, Codice, Gestito, Tipo) VALUES (1, 'ROSSI MARIO', 'RSSMRA70A01H501U', 'S', 'P'), (2, 'BIANCHI LUCA', 'BNCLCU80A01F205X', 'S', 'P'), (3, 'VERDI ANNA', 'VRDNNA75A41L219K', 'N', 'P')",
+                "INSERT INTO ANAGRAFES (ID, Denominazione, Codice, Partita, Rappresentante, Carica, ID_Pers, Gestito) VALUES (1, 'ALFA SRL', '01234560157', '01234560157', 'ROSSI MARIO', 'AMMINISTRATORE', '1', 'S'), (2, 'BETA SPA', '07654320963', '07654320963', 'BIANCHI LUCA', 'PRESIDENTE', '2', 'N')")
+        Execute(statements)
+        Dim f As New Global.Diario.Form1()
+        f.Show()
+        Pump()
+        Return f
+    End Function
+
+    ''' <summary>The rows of a query, each as its values joined by "|", dates as dd/MM/yyyy.</summary>
+    Public Function Rows(sql As String) As List(Of String)
+        Return Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) If(TypeOf v Is Date, CDate(v).ToString("dd/MM/yyyy"), Convert.ToString(v))))).ToList()
+    End Function
+
+    ''' <summary>One column of the rows a report viewer was given.</summary>
+    Public Function Report(viewer As Microsoft.Reporting.WinForms.ReportViewer, column As String) As List(Of String)
+        Dim table As DataTable = viewer.Controls.OfType(Of DataGridView).Single().DataSource
+        Return table.Rows.Cast(Of DataRow).Select(Function(r) If(TypeOf r(column) Is Date, CDate(r(column)).ToString("dd/MM/yyyy"), CStr(r(column)))).ToList()
+    End Function
+End Module
