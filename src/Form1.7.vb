@@ -343,11 +343,11 @@ Partial Public Class Form1
 
         TabControl2.SelectedTab = TabPage7
 
-        C33.Checked = False
+        C36.Checked = False
         C34.Checked = False
 
         C35.Checked = False
-        C35.Checked = False
+        C37.Checked = False
 
         C38.Checked = False
         C39.Checked = False
@@ -371,11 +371,11 @@ Partial Public Class Form1
             Panel7.Visible = False
             ' Unchecking C39 or C40 runs its handler, which hides Cbo10. It is shown again below,
             ' so it must come after these lines.
-            C33.Checked = False
+            C36.Checked = False
             C34.Checked = False
 
             C35.Checked = False
-            C35.Checked = False
+            C37.Checked = False
 
             C39.Checked = False
             C40.Checked = False
@@ -463,7 +463,7 @@ Partial Public Class Form1
             DataGridView5.Columns(7).HeaderText = "P.IVA"
             DataGridView5.Columns(8).HeaderText = "INIZIO ATT."
 
-            DataGridView5.Columns(12).HeaderText = "NOTE"
+            DataGridView5.Columns(19).HeaderText = "NOTE"
             DataGridView5.Columns(13).Visible = False
             DataGridView5.Columns(14).Visible = False
             DataGridView5.Columns(1).DefaultCellStyle.ForeColor = Color.Black
@@ -502,7 +502,7 @@ Partial Public Class Form1
             DataGridView5.Columns(8).HeaderText = "INIZIO ATT."
 
 
-            DataGridView5.Columns(12).HeaderText = "NOTE"
+            DataGridView5.Columns(19).HeaderText = "NOTE"
             DataGridView5.Columns(13).Visible = False
             DataGridView5.Columns(14).Visible = False
             DataGridView5.Columns(1).DefaultCellStyle.ForeColor = Color.Black
@@ -511,10 +511,16 @@ Partial Public Class Form1
         End If
 
         If Cbo10.Text = "P" And C38.Checked = True Then
-            Panel5.Visible = True
+            Panel7.Visible = True
             Panel6.Visible = False
+            Panel5.Visible = False
             Cbo10.Visible = True
 
+            ' A person's tax code has 16 characters.
+            T14.MaxLength = 16
+            T14.Text = ""
+
+            T14.Focus()
         End If
 
         If Cbo10.Text = "P" And C39.Checked = True Then
@@ -616,11 +622,11 @@ Partial Public Class Form1
 
         T6.Focus()
 
-        C33.Checked = False
+        C36.Checked = False
         C34.Checked = False
 
         C35.Checked = False
-        C35.Checked = False
+        C37.Checked = False
 
         C38.Checked = False
         C39.Checked = False
@@ -756,11 +762,11 @@ Partial Public Class Form1
     Private Sub C39_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C39.CheckedChanged
         If C39.Checked Then
             Panel7.Visible = False
-            C33.Checked = False
+            C36.Checked = False
             C34.Checked = False
 
             C35.Checked = False
-            C35.Checked = False
+            C37.Checked = False
 
             ' Unchecking C38 or C40 runs its handler, which hides Cbo10 and clears fields. Cbo10
             ' is shown and refilled after this, so the order matters.

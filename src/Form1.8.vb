@@ -45,7 +45,7 @@ Partial Public Class Form1
             If Scelta = vbNo Then Exit Sub
             If Scelta = vbYes Then
                 If T2.Text <> "" And Cmd5.Text = "Inserisci" Then
-                    If M6.Text = "" Then
+                    If Not M6.MaskCompleted Then
                         ' An empty date is replaced by the "00/00/0000" placeholder before it is
                         ' written to DAL.
                         M6.Text = "00/00/0000"
@@ -103,7 +103,7 @@ Partial Public Class Form1
             Scelta = MsgBox("VUOI AGGIORNARE QUESTO SOGGETTO ? ", MsgBoxStyle.YesNo, "AGGIORNAMENTO SOGGETTO")
             If Scelta = vbNo Then Exit Sub
             If Scelta = vbYes Then
-                If M6.Text = "" Then
+                If Not M6.MaskCompleted Then
                     M6.Text = "00/00/0000"
                 End If
                 Dim Scrittura1 As String
@@ -171,10 +171,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabPage7_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage7.Enter
-        C33.Checked = False
+        If DentroTabPage7 Then Exit Sub
+        DentroTabPage7 = True
+        C36.Checked = False
         C34.Checked = False
         C35.Checked = False
-        C35.Checked = False
+        C37.Checked = False
         C38.Checked = False
         C39.Checked = False
         C40.Checked = False
@@ -193,9 +195,8 @@ Partial Public Class Form1
         Dim data1, sDate, Elenco, sDate1, sTime, T_Proc As String
         Dim GIORNATA As Date = Date.Now
         Dim OraPros As Date
-        ' And binds tighter than Or, so the Cbo10 = "P" test applies only to "Elimina"; with
-        ' "Aggiorna" this branch runs whatever Cbo10 holds.
-        If Cmd5.Text = "Aggiorna" Or Cmd5.Text = ("Elimina") And Cbo10.Text = "P" Then
+        ' Each branch acts only under its own subject type in Cbo10, in update or delete mode.
+        If (Cmd5.Text = "Aggiorna" Or Cmd5.Text = ("Elimina")) And Cbo10.Text = "P" Then
             ' ***************  PERSONA
             CaricaCitta()
             CaricaPR()
@@ -244,7 +245,7 @@ Partial Public Class Form1
         End If
 
         ' ********************** SOCIETA
-        If Cmd6.Text = "Aggiorna" Or Cmd6.Text = ("Elimina") And Cbo10.Text = "S" Then
+        If (Cmd6.Text = "Aggiorna" Or Cmd6.Text = ("Elimina")) And Cbo10.Text = "S" Then
             CaricaCAPS()
             CaricaCITTAS()
             CCIAAS()
@@ -345,10 +346,10 @@ Partial Public Class Form1
     Private Sub C40_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles C40.CheckedChanged
         If C40.Checked = True Then    ' NUOVA PERSONA ANAGRAFICA
             Panel7.Visible = False
-            C33.Checked = False
+            C36.Checked = False
             C34.Checked = False
             C35.Checked = False
-            C35.Checked = False
+            C37.Checked = False
             C38.Checked = False
             C39.Checked = False
             Cbo10.Visible = True
@@ -397,10 +398,10 @@ Partial Public Class Form1
         M9.Text = ""
         M11.Text = ""
         DataGridView6.Visible = True
-        C33.Checked = False
+        C36.Checked = False
         C34.Checked = False
         C35.Checked = False
-        C35.Checked = False
+        C37.Checked = False
         C38.Checked = False
         C39.Checked = False
         ' As in the delete branch, unchecking C40 runs its handler, which also clears the combo

@@ -290,12 +290,12 @@ Partial Public Class Form1
         Dim dt As Date = DateTime.Now
         Dim oggidata2 As String
         oggidata2 = dt.ToShortDateString
-        ' Preset to today, so a row whose CANCELLATA cell cannot be read leaves today's date here
-        ' instead of the previous record's value.
-        M11.Text = oggidata2
+        ' Preset as in DataGridView5_CellClick, so a row whose cell cannot be read leaves no
+        ' cancellation date in M11 and today's date in M10 instead of the previous record's value.
+        M11.Text = "00/00/0000"
         M8.Text = "00/00/0000"
         M9.Text = "00/00/0000"
-        M10.Text = "00/00/0000"
+        M10.Text = oggidata2
         row = DataGridView7.CurrentRow.Index
         L25.Text = DataGridView7(0, row).Value
         T7.Text = DataGridView7(1, row).Value
@@ -347,7 +347,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CancellaValoriTextbox()
-        Dim Pc As New Form.ControlCollection(Me)
+        Dim Pc As Control.ControlCollection = New Form.ControlCollection(Me)
         Dim c As Control
 
         ' Controls holds only the direct children of the active form, so text boxes inside panels
@@ -364,7 +364,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CancellaValoriCombobox()
-        Dim Pc As New Form.ControlCollection(Me)
+        Dim Pc As Control.ControlCollection = New Form.ControlCollection(Me)
         Dim c As Control
 
         ' As above, only combo boxes placed directly on the active form are cleared, not those
@@ -451,7 +451,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' When Cbo10 is "S", the tax code in T14 is checked against companies (ANAGRAFEs). When it is
     ''' "P", the code is checked against persons (ANAGRAFEP). With no match, the code is copied into
-    ''' T9 and T10, the lists are loaded, and the matching entry area is switched to insert mode.
+    ''' T9 and T10 for a company or T2 for a person, the lists are loaded, and the matching entry
+    ''' area is switched to insert mode.
     ''' </summary>
     Private Sub ControlloInserimentoSoggetto()
 
@@ -541,11 +542,10 @@ Partial Public Class Form1
 
 
             Else
-                T9.Text = T14.Text
-                T10.Text = T14.Text
+                T2.Text = T14.Text
                 Panel7.Visible = False
                 Panel6.Visible = False
-                Panel5.Visible = False
+                Panel5.Visible = True
                 DataGridView6.Visible = True
                 CaricaCitta()
                 CaricaPR()
@@ -576,7 +576,7 @@ Partial Public Class Form1
 
     Private Sub Cmd7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd7.Click
         'CONTROLLO SE AVVENUTA LA RICERCA E SELEZIONATO SE PERSONA O SOCIETA E CHECKCASELLA PROCIACCIATA(Personalizzato per ogni tabella)
-        If T14.Text <> "" And Cbo10.Text = "S" And C38.Checked = True Then
+        If T14.Text <> "" And (Cbo10.Text = "S" Or Cbo10.Text = "P") And C38.Checked = True Then
             'SE TUTTI E TRE LE CONDIZIONI SONO OK PROCEDO CON IL CONTROLLO INSERIMENTO ALL'INTERNO DEL DATABASE
             ControlloInserimentoSoggetto()
         End If

@@ -1686,7 +1686,7 @@ Partial Class Form1
         Me.C37.Name = "C37"
         Me.C37.Size = New System.Drawing.Size(221, 20)
         Me.C37.TabIndex = 46
-        Me.C37.Text = "Visual. / Stampa  Società Gestite"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)
+        Me.C37.Text = "Visual. / Stampa  Società NGestite"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)
         Me.C37.UseVisualStyleBackColor = true
         '
         'C36

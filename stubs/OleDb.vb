@@ -20,6 +20,7 @@ Namespace Global.System.Data.OleDb
             SqliteFunction.RegisterFunction(GetType(JetCDate))
             SqliteFunction.RegisterFunction(GetType(JetCInt))
             SqliteFunction.RegisterFunction(GetType(JetIsNumeric))
+            SqliteFunction.RegisterFunction(GetType(JetCStr))
             SqliteFunction.RegisterFunction(GetType(JetDate))
         End Sub
 
@@ -172,6 +173,9 @@ Namespace Global.System.Data.OleDb
                         value = ToColumnType(value, types(columnOf(i)))
                     ElseIf TypeOf value Is String AndAlso IsComparedDate(tokens, words, w, CStr(value)) Then
                         value = ToColumnType(value, "DATETIME")
+                    ElseIf (TypeOf value Is Double OrElse TypeOf value Is Single OrElse TypeOf value Is Decimal) AndAlso CDec(value) = Decimal.Truncate(CDec(value)) Then
+                        ' A whole number compares as Jet writes it, so ID LIKE 2.0 matches ID 2.
+                        value = Convert.ToInt64(value)
                     End If
                     Dim name As String = "@p" & cmd.Parameters.Count
                     cmd.Parameters.AddWithValue(name, value)
@@ -348,6 +352,15 @@ Namespace Global.System.Data.OleDb
         Public Overrides Function Invoke(ByVal args() As Object) As Object
             If IsDBNull(args(0)) Then Return DBNull.Value
             Return Convert.ToInt32(OleDbCommand.ToNumber(args(0)))
+        End Function
+    End Class
+
+    <SqliteFunction(Name:="CSTR", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Friend Class JetCStr
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(ByVal args() As Object) As Object
+            If IsDBNull(args(0)) Then Return DBNull.Value
+            Return Convert.ToString(args(0), CultureInfo.CurrentCulture)
         End Function
     End Class
 

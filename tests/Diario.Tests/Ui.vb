@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports Mono.Data.Sqlite
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -103,13 +104,31 @@ Public Module Office
     Public Function OpenForm1(ParamArray statements() As String) As Global.Diario.Form1
         FreshDatabase()
         Execute("INSERT INTO ANAGRAFEP (ID, Cognome, Codice, Gestito, Tipo) VALUES (1, 'ROSSI MARIO', 'RSSMRA70A01H501U', 'S', 'P'), (2, 'BIANCHI LUCA', 'BNCLCU80A01F205X', 'S', 'P'), (3, 'VERDI ANNA', 'VRDNNA75A41L219K', 'N', 'P')",
-                "INSERT INTO ANAGRAFES (ID, Denominazione, Codice, Partita, Rappresentante, Carica, ID_Pers, Gestito) VALUES (1, 'ALFA SRL', '01234560157', '01234560157', 'ROSSI MARIO', 'AMMINISTRATORE', '1', 'S'), (2, 'BETA SPA', '07654320963', '07654320963', 'BIANCHI LUCA', 'PRESIDENTE', '2', 'N')")
+                "INSERT INTO ANAGRAFES (ID, Denominazione, Sede, Citta, Codice, Partita, Rappresentante, Carica, ID_Pers, Gestito) VALUES (1, 'ALFA SRL', 'VIA PO 1', 'TORINO', '01234560157', '01234560157', 'ROSSI MARIO', 'AMMINISTRATORE', '1', 'S'), (2, 'BETA SPA', 'VIA MAZZINI 9', 'MILANO', '07654320963', '07654320963', 'BIANCHI LUCA', 'PRESIDENTE', '2', 'N')")
         Execute(statements)
         Dim f As New Global.Diario.Form1()
         f.Show()
         Pump()
+        MarkActive(f)
         Return f
     End Function
+
+    Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11" (display As IntPtr) As IntPtr
+    Private Declare Function XInternAtom Lib "libX11" (display As IntPtr, <MarshalAs(UnmanagedType.LPStr)> name As String, onlyIfExists As Boolean) As IntPtr
+    Private Declare Function XChangeProperty Lib "libX11" (display As IntPtr, window As IntPtr, [property] As IntPtr, type As IntPtr, format As Integer, mode As Integer, data As IntPtr(), count As Integer) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (display As IntPtr) As Integer
+
+    ''' <summary>
+    ''' Names the form as the active window on the root window, as a desktop's window manager does;
+    ''' Form.ActiveForm reads it there.
+    ''' </summary>
+    Private Sub MarkActive(f As Form)
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", False), New IntPtr(33), 32, 0, {f.Handle}, 1)
+        XCloseDisplay(display)
+        Pump()
+    End Sub
 
     ''' <summary>The rows of a query, each as its values joined by "|", dates as dd/MM/yyyy.</summary>
     Public Function Rows(sql As String) As List(Of String)
