@@ -43,7 +43,7 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public Property ProcessingMode As ProcessingMode
         Public ReadOnly Property LocalReport As New LocalReport
         Public Property DocumentMapCollapsed As Boolean
-        Public Property PageSettings As PageSettings
+        Private PageSettings As PageSettings
 
         Public Sub SetPageSettings(ByVal settings As PageSettings)
             PageSettings = settings
