@@ -384,8 +384,8 @@ Err_Reload:
             CaricaGruppo()
             Dim myRow As Integer = DataGridView1.CurrentRow.Index
             L1.Text = CStr(DataGridView1(0, myRow).Value)
-            ' The DateTimePicker parses this text with the current culture.
-            D1.Text = CStr(DataGridView1(1, myRow).Value)
+            ' The row's date is given to the DateTimePicker as its value.
+            D1.Value = CDate(DataGridView1(1, myRow).Value)
             T1.Text = CStr(DataGridView1(2, myRow).Value)
             Cbo1.Text = CStr(DataGridView1(3, myRow).Value)
             Cbo2.Text = CStr(DataGridView1(4, myRow).Value)

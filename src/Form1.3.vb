@@ -539,7 +539,7 @@ Partial Public Class Form1
         If L1.Text <> "" And Cmd1.Text = "Inserisci" Then Call eRROREdUPLICAZIONEcARTA()
 
 
-        If L1.Text = "" Or Cbo1.Text = "" Or Cbo2.Text = "" Or M1.Text = "" Or Cbo3.Text = "" Then
+        If L1.Text = "" Or Cbo1.Text = "" Or Cbo2.Text = "" Or Not M1.MaskCompleted Or Cbo3.Text = "" Then
 
 
             MsgBox("ERRORE- ALCUNI CAMPI NON SONO STATI INSERITI ! ", MsgBoxStyle.Exclamation, "ERRORE.........")

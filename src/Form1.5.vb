@@ -705,8 +705,13 @@ Partial Public Class Form1
 
             L17.Text = DataGridView3.Item(0, rowindex).Value
             L16.Text = DataGridView3.Item(1, rowindex).Value
-            ' The subject type is set first so Cbo7's list for that type is loaded before its text
+            ' Cells 3 to 6 are read first, because setting Cbo6 to another type empties the grid.
+            ' The subject type is set next so Cbo7's list for that type is loaded before its text
             ' is filled in.
+            Dim Soggetto As Object = DataGridView3.Item(3, rowindex).Value
+            Dim Codice As Object = DataGridView3.Item(4, rowindex).Value
+            Dim Dal As Object = DataGridView3.Item(5, rowindex).Value
+            Dim Al As Object = DataGridView3.Item(6, rowindex).Value
             Cbo6.Text = DataGridView3.Item(2, rowindex).Value
             If Cbo6.Text = "S" Then
                 Call CaricaSoggettoSocieta()
@@ -715,10 +720,10 @@ Partial Public Class Form1
                 Call CaricaSoggetto()
             End If
 
-            Cbo7.Text = DataGridView3.Item(3, rowindex).Value
-            L18.Text = DataGridView3.Item(4, rowindex).Value
-            M3.Text = DataGridView3.Item(5, rowindex).Value
-            M4.Text = DataGridView3.Item(6, rowindex).Value
+            Cbo7.Text = Soggetto
+            L18.Text = Codice
+            M3.Text = Dal
+            M4.Text = Al
             Panel3.Visible = True
             Cbo7.Focus()
 

@@ -524,6 +524,7 @@ Partial Class Form1
         '
         'TabPage1
         '
+        Me.TabPage1.AutoScroll = true
         Me.TabPage1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.TabPage1.Controls.Add(Me.Cbo4)
         Me.TabPage1.Controls.Add(Me.Panel1)
@@ -834,6 +835,7 @@ Partial Class Form1
         '
         'TabPage5
         '
+        Me.TabPage5.AutoScroll = true
         Me.TabPage5.Controls.Add(Me.C15)
         Me.TabPage5.Controls.Add(Me.C14)
         Me.TabPage5.Controls.Add(Me.C13)
@@ -907,6 +909,7 @@ Partial Class Form1
         '
         'TabPage3
         '
+        Me.TabPage3.AutoScroll = true
         Me.TabPage3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.TabPage3.Controls.Add(Me.Panel2)
         Me.TabPage3.Controls.Add(Me.C19)
@@ -1129,6 +1132,7 @@ Partial Class Form1
         '
         'TabPage4
         '
+        Me.TabPage4.AutoScroll = true
         Me.TabPage4.Controls.Add(Me.ReportViewer2)
         Me.TabPage4.Location = New System.Drawing.Point(4, 25)
         Me.TabPage4.Name = "TabPage4"
@@ -1148,6 +1152,7 @@ Partial Class Form1
         '
         'TabPage2
         '
+        Me.TabPage2.AutoScroll = true
         Me.TabPage2.Controls.Add(Me.ReportViewer3)
         Me.TabPage2.Controls.Add(Me.Cbo6)
         Me.TabPage2.Controls.Add(Me.Panel3)
@@ -1412,6 +1417,7 @@ Partial Class Form1
         '
         'TabPage6
         '
+        Me.TabPage6.AutoScroll = true
         Me.TabPage6.Controls.Add(Me.Panel4)
         Me.TabPage6.Controls.Add(Me.ReportViewer4)
         Me.TabPage6.Controls.Add(Me.DataGridView4)
@@ -1657,6 +1663,7 @@ Partial Class Form1
         '
         'TabPage7
         '
+        Me.TabPage7.AutoScroll = true
         Me.TabPage7.Controls.Add(Me.C37)
         Me.TabPage7.Controls.Add(Me.C36)
         Me.TabPage7.Controls.Add(Me.ReportViewer5)
@@ -2638,6 +2645,7 @@ Partial Class Form1
         '
         'TabPage8
         '
+        Me.TabPage8.AutoScroll = true
         Me.TabPage8.Controls.Add(Me.L51)
         Me.TabPage8.Controls.Add(Me.Cbo25)
         Me.TabPage8.Controls.Add(Me.C42)

@@ -67,8 +67,9 @@ Public Class DiarioTests
             f.T2.Text = "1.234,50"
             Answer(DialogResult.Yes, DialogResult.OK)
             f.Cmd1.PerformClick()
-            Dim rows As DataTable = Query("SELECT NOTA, IMPORTO FROM Diario ORDER BY ID")
+            Dim rows As DataTable = Query("SELECT NOTA, IMPORTO, DATA FROM Diario ORDER BY ID")
             Assert.Equal("Prima, corretta", rows.Rows(0)("NOTA"))
+            Assert.Equal(New Date(2026, 1, 20), rows.Rows(0)("DATA"))
             Assert.Equal(1234.5, Convert.ToDouble(rows.Rows(0)("IMPORTO")))
             Assert.Equal("Seconda", rows.Rows(1)("NOTA"))
         End Using

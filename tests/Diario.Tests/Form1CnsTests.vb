@@ -90,7 +90,12 @@ Public Class Form1CnsTests
             f.Cbo2.Text = ""
             Answer(DialogResult.OK)
             f.Cmd1.PerformClick()
-            Assert.Equal({"ERRORE.........: ERRORE- ALCUNI CAMPI NON SONO STATI INSERITI ! "}, Shown)
+            f.Cbo2.Text = "S"
+            f.M1.Text = ""
+            Answer(DialogResult.OK)
+            f.Cmd1.PerformClick()
+            Dim missing As String = "ERRORE.........: ERRORE- ALCUNI CAMPI NON SONO STATI INSERITI ! "
+            Assert.Equal({missing, missing}, Shown)
             Assert.Equal(3, Query("SELECT * FROM Carta").Rows.Count)
         End Using
     End Sub

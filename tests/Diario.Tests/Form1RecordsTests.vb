@@ -165,6 +165,25 @@ Public Class Form1RecordsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CustodianModifyOfAPersonAfterACompanyInsertKeepsThePersonsData()
+        Using f = OpenForm1(Custodians, "DELETE FROM DEPOSITARIO WHERE TIPO = 'S'")
+            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.C24.Checked = True
+            Pick(f.Cbo6, "S")
+            Pick(f.Cbo7, "BETA SPA")
+            f.M3.Text = "01/01/2018"
+            Answer(DialogResult.Yes, DialogResult.OK)
+            f.Cmd3.PerformClick()
+            f.C25.Checked = True
+            ClickCell(f.DataGridView3, 3, 1)
+            Answer(DialogResult.Yes, DialogResult.OK)
+            f.Cmd3.PerformClick()
+            Assert.Equal({"1|P|ROSSI MARIO|RSSMRA70A01H501U|01/01/2020|00/00/0000", "2|S|BETA SPA|07654320963|01/01/2018|00/00/0000"},
+                         Rows("SELECT ID_SOGG, TIPO, SOGGETTO, CODICE, DAL, AL FROM DEPOSITARIO ORDER BY ID"))
+        End Using
+    End Sub
+
     Private Shared ReadOnly Drawers As String = "INSERT INTO CASSETTOFISCALE (ID_Soggetto, Denominazione, Codice_Fiscale, Scadenza, Aggiornamento) VALUES (2, 'BETA SPA', '07654320963', " & Stored(New Date(2026, 3, 1)) & ", '01/01/2026'), (1, 'ROSSI MARIO', 'RSSMRA70A01H501U', " & Stored(New Date(2027, 1, 15)) & ", '01/01/2026')"
 
     <Fact>
