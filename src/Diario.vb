@@ -34,9 +34,8 @@ Public Class Diario
     Private Sub Diario_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Chiudi1 = 1 Then End
         Dim intTmp As Object
-        ' The style flags are summed: 4 + 16 + 32 + 256 = 308. Since 16 + 32 is 48, the
-        ' Exclamation value, that icon is shown, and DefaultButton2 makes No the default answer.
-        intTmp = MsgBox("Chiudere il Programma?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Chiudi")
+        ' DefaultButton2 makes No the default answer.
+        intTmp = MsgBox("Chiudere il Programma?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Chiudi")
         If intTmp = MsgBoxResult.Yes Then
             End
         Else
@@ -65,7 +64,7 @@ Public Class Diario
             ToolStripStatusLabel5.Text = "Release by Valsara 2018 vers. 1.0"
         Catch ex As Exception
             ToolStripStatusLabel2.Text = "Indirizzo IP:  127.0.0.1"
-            ToolStripStatusLabel3.Text = "Data corrente: " & Now.Date.ToString.Substring(0, 8)
+            ToolStripStatusLabel3.Text = "Data corrente: " & Now.Date.ToString.Substring(0, 10)
             ToolStripStatusLabel4.Text = "Ora corrente: " & Now.TimeOfDay.ToString.Substring(0, 8)
             ToolStripStatusLabel5.Text = "Release by Valsara 2018 vers.1.0"
             Exit Try
@@ -78,7 +77,7 @@ Public Class Diario
     Private Sub EsciToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EsciToolStripMenuItem.Click
         If Chiudi1 = 1 Then End
         Dim intTmp As Object
-        intTmp = MsgBox("Chiudere il Programma?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Chiudi")
+        intTmp = MsgBox("Chiudere il Programma?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Chiudi")
         If intTmp = MsgBoxResult.Yes Then
             End
         Else
@@ -135,6 +134,7 @@ Public Class Diario
                 ds = New DataSet
                 ' Fill only executes the statement; the DataSet stays empty.
                 da.Fill(ds)
+                cnStr.Close()
                 MessageBox.Show("LA NOTA E' STATA INSERITA !", "INSERIMENTO NOTA", MessageBoxButtons.OK, MessageBoxIcon.Question)
                 AggiornaDatagridview1()
                 D1.Value = DateTime.Now
@@ -167,6 +167,7 @@ Public Class Diario
                 da = New OleDbDataAdapter(Aggs, cnStr)
                 ds = New DataSet
                 da.Fill(ds)
+                cnStr.Close()
                 MessageBox.Show("LA NOTA E' STATA AGGIORNATA !", "AGGIORNAMENTO NOTA ", MessageBoxButtons.OK, MessageBoxIcon.Question)
                 ' The grid was already cleared on the pick, so the next menu choice reloads it.
                 Panel1.Visible = False
@@ -181,7 +182,8 @@ Public Class Diario
             If res = vbNo Then Exit Sub
             If res = vbYes Then
                 Dim riga1 As String = Replace(Cbo1.Text.ToString, "'", "''")
-                ' Int throws unless L1 holds a number, so a row must be picked before deleting.
+                ' Until a row is picked L1 holds no ID, and nothing is deleted.
+                If Not IsNumeric(L1.Text) Then Exit Sub
                 Elimina = "DELETE * FROM DIARIO WHERE ID LIKE " & Int(L1.Text)
                 cnStr.Open()
                 da = New OleDbDataAdapter(Elimina, cnStr)
@@ -413,8 +415,8 @@ Err_Reload:
     End Sub
 
     ''' <summary>
-    ''' Reports always use Report1.rdlc. Its path is resolved against the current directory, which
-    ''' can differ from Application.StartupPath when the program is started from elsewhere.
+    ''' Reports always use Report1.rdlc. Its path is resolved against Application.StartupPath, the
+    ''' executable's folder.
     ''' </summary>
     Private Sub ReportViewer1_Load(sender As Object, e As System.EventArgs) Handles ReportViewer1.Load
         ReportViewer1.Visible = True
@@ -430,7 +432,7 @@ Err_Reload:
         adapt.Fill(ds1, "DIARIO")
 
         ReportViewer1.ProcessingMode = ProcessingMode.Local
-        ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report1.rdlc"
+        ReportViewer1.LocalReport.ReportPath = Application.StartupPath & "\Report1.rdlc"
         ReportViewer1.LocalReport.DataSources.Clear()
         ' The name "DataSet1" must match the dataset name inside Report1.rdlc, or the report finds
         ' no data.
@@ -471,14 +473,16 @@ Err_Reload:
     End Sub
 
     ''' <summary>
-    ''' Under Italian settings "##,#0.00" turns "1234,5" into "1.234,50". Convert.ToSingle parses
+    ''' Under Italian settings "##,#0.00" turns "1234,5" into "1.234,50". Decimal.TryParse parses
     ''' with the current culture.
     ''' </summary>
     Private Sub T2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles T2.LostFocus
         ' quando esci dal campo T2 scrive in formato standard italiano 00.000,00 
         If Not T2.Text = "" Then
-            Dim SaveImposta As Single = Convert.ToSingle(T2.Text)
-            T2.Text = SaveImposta.ToString("##,#0.00")
+            Dim SaveImposta As Decimal
+            If Decimal.TryParse(T2.Text, SaveImposta) Then
+                T2.Text = SaveImposta.ToString("##,#0.00")
+            End If
             Exit Sub
         End If
     End Sub
@@ -550,7 +554,7 @@ Err_Reload:
             ds1 = New DataSet("DataSet1")
             adapt.Fill(ds1, "DIARIO")
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report1.rdlc"
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath & "\Report1.rdlc"
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds1.Tables("DIARIO")))
             ReportViewer1.DocumentMapCollapsed = True
@@ -586,7 +590,7 @@ Err_Reload:
             ds1 = New DataSet("DataSet1")
             adapt.Fill(ds1, "DIARIO")
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report1.rdlc"
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath & "\Report1.rdlc"
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds1.Tables("DIARIO")))
             ReportViewer1.DocumentMapCollapsed = True
@@ -624,7 +628,7 @@ Err_Reload:
             ds1 = New DataSet("DataSet1")
             adapt.Fill(ds1, "DIARIO")
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report1.rdlc"
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath & "\Report1.rdlc"
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds1.Tables("DIARIO")))
             ReportViewer1.DocumentMapCollapsed = True
