@@ -99,7 +99,7 @@ Partial Public Class Form1
 
         End If
         ' DefaultButton2 makes No the default, so pressing Enter does not close the program.
-        Risposta3 = MsgBox("Chiudere il Programma?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Chiudi")
+        Risposta3 = MsgBox("Chiudere il Programma?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Chiudi")
         ' End stops the whole process at once, not just this form, and raises no further form
         ' events.
         If Risposta3 = vbYes Then
