@@ -7,7 +7,7 @@ Partial Public Class Form1
 
         Dim x2
         ' The second button (No) is the default, so pressing Enter keeps the program open.
-        x2 = MsgBox("Chiudere il Programma?", vbQuestion + vbDefaultButton2 + vbYesNo + vbCritical, "Chiudi")
+        x2 = MsgBox("Chiudere il Programma?", vbQuestion + vbDefaultButton2 + vbYesNo, "Chiudi")
         ' End stops the process at once, without raising the form's closing events.
         If x2 = vbYes Then End Else Exit Sub
 
@@ -56,6 +56,7 @@ Partial Public Class Form1
             lvitem.SubItems.Add(myreader(1).ToString.Trim)
             lvitem.SubItems.Add(myreader(2).ToString.Trim)
             lvitem.SubItems.Add(myreader(3).ToString.Trim)
+            LV1.Items.Add(lvitem)
 
         Loop
         myreader.Close()
@@ -136,8 +137,8 @@ Partial Public Class Form1
             myconnection.Close()
             DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
-            ' In this query column 0 is NCARTA, so hiding it hides the card number column.
-            DataGridView1.Columns(0).Visible = False
+            ' In this query column 0 is NCARTA, the sort key, so it stays visible.
+            DataGridView1.Columns(0).Visible = True
         End If
         If C1.Checked = False Then
 
@@ -586,7 +587,7 @@ Partial Public Class Form1
             If U = MsgBoxResult.No Then Exit Sub
             If U = MsgBoxResult.Yes Then
 
-                strSQL = "INSERT INTO CARTA(NCARTA,NOMINATIVO,SCADENZA,GESTITO,ID_SOGGETTO) values(?,?,?,?,?);"
+                strSQL = "UPDATE CARTA SET NCARTA = ?, NOMINATIVO = ?, SCADENZA = ?, GESTITO = ?, ID_SOGGETTO = ? WHERE ID = ?;"
                 con.Open()
                 adp = New OleDb.OleDbDataAdapter(strSQL, con)
                 adp.SelectCommand.Parameters.AddWithValue("?", Cbo3.Text.ToString)
@@ -594,6 +595,7 @@ Partial Public Class Form1
                 adp.SelectCommand.Parameters.AddWithValue("?", M1.Text.ToString)
                 adp.SelectCommand.Parameters.AddWithValue("?", Cbo2.Text.ToString)
                 adp.SelectCommand.Parameters.AddWithValue("?", L1.Text)
+                adp.SelectCommand.Parameters.AddWithValue("?", Int(L2.Text))
                 ds21 = New DataSet
                 adp.Fill(ds21)
 
@@ -692,6 +694,8 @@ Partial Public Class Form1
             Cbo1.Text = ""
             ' Clearing L1 and Cbo1 here is how the caller learns of the duplicate. It has no
             ' return value to check.
+            DR5.Close()
+            CNN5.Close()
             Exit Sub
         Loop
         DR5.Close()
@@ -715,6 +719,8 @@ Partial Public Class Form1
             Call MessageBox.Show("IL SOGGETTO E' GIA' PRESENTE  !", "DUPLICAZIONE", MessageBoxButtons.OK, MessageBoxIcon.Question)
             L10.Text = ""
             Cbo5.Text = ""
+            DR5.Close()
+            CNN5.Close()
             Exit Sub
         Loop
         DR5.Close()
@@ -750,6 +756,8 @@ Partial Public Class Form1
         ' Any failing step here is skipped without a message, for instance a null cell value that
         ' cannot go into a Text property. Later assignments still run.
         On Error Resume Next
+        ' The filters' four-column grids lack the columns read below, so a click on them is ignored.
+        If DataGridView1.Columns.Count <= 10 Then Exit Sub
         If Cmd1.Text = "Aggiorna" Or Cmd1.Text = "Elimina" Then
 
 
@@ -763,6 +771,7 @@ Partial Public Class Form1
             A = DataGridView1.CurrentRow.Index
             ' These column positions assume the grid was filled by SELECT * FROM CARTA. Reordering
             ' or adding table columns shifts every value read here.
+            L1.Text = "" : L2.Text = "" : Cbo1.Text = "" : Cbo2.Text = "" : M1.Text = "" : Cbo3.Text = ""
             L2.Text = DataGridView1.Item(0, A).Value
             Cbo3.Text = DataGridView1.Item(1, A).Value
             Cbo1.Text = DataGridView1.Item(2, A).Value
