@@ -572,15 +572,15 @@ Partial Public Class Form1
     Private Sub C17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C17.CheckedChanged
         If C17.Checked = True Then
             Panel2.Visible = True
+            C16.Checked = False
+            C18.Checked = False
+            C19.Checked = False
+
             DataGridView2.CancelEdit()
             ' Pending edits are dropped and the grid emptied, so nothing from the list stays
             ' visible while a company is picked for insertion.
             DataGridView2.Columns.Clear()
             DataGridView2.DataSource = Nothing
-
-            C16.Checked = False
-            C18.Checked = False
-            C19.Checked = False
 
             Cbo5.Text = "Seleziona"
             CaricaSoggettoSocieta()
@@ -634,14 +634,15 @@ Partial Public Class Form1
         cmd.Parameters.AddWithValue("DENOMINAZIONE", Cbo5.Text)
 
         dr = cmd.ExecuteReader
-        ' The result of Read is not checked. When no company matches, the Item calls below throw
-        ' InvalidOperationException, and with several matches only the first row is used.
-        dr.Read()
+        ' When no company matches, Read returns False and the Item calls below are skipped; with
+        ' several matches only the first row is used.
+        If dr.Read() Then
 
-        ' Column 1 (DENOMINAZIONE) is skipped: L10 gets ID, L12 gets CODICE and L13 gets PARTITA.
-        L10.Text = dr.Item(0).ToString.Trim
-        L12.Text = dr.Item(2).ToString.Trim
-        L13.Text = dr.Item(3).ToString.Trim
+            ' Column 1 (DENOMINAZIONE) is skipped: L10 gets ID, L12 gets CODICE and L13 gets PARTITA.
+            L10.Text = dr.Item(0).ToString.Trim
+            L12.Text = dr.Item(2).ToString.Trim
+            L13.Text = dr.Item(3).ToString.Trim
+        End If
 
         dr.Close()
         conn.Close()
