@@ -59,6 +59,7 @@ Partial Public Class Form1
                     ' OleDb matches "?" placeholders by position only, so the AddWithValue calls
                     ' below must follow this column list exactly: 15 columns, 15 values.
                     Sql = "INSERT INTO ANAGRAFEP (ID,COGNOME,RESIDENZA,CITTA,PR,CAP,CODICE,PARTITA,DAL,CCIAA,REA,GESTITO,NOTE1,TIPO,AGG) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?);"
+                    Try
                     cn.Open()
                     ' The command runs through the adapter's SelectCommand, and Fill is what
                     ' executes it; no rows come back, so ds stays empty.
@@ -82,6 +83,9 @@ Partial Public Class Form1
                     End With
                     ds = New DataSet
                     da.Fill(ds)
+                    Finally
+                        cn.Close()
+                    End Try
                     MessageBox.Show("IL SOGGETTO E' STATO INSERITO !", "Inserimento  CNS", MessageBoxButtons.OK, MessageBoxIcon.Question)
                     cn.Close()
                     ' These calls come after cn.Close, so they run with this connection already
@@ -187,8 +191,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DataGridView5_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellClick
-        ' Every failing line is skipped and execution continues, so a cell that cannot be assigned
-        ' leaves that field at its previous or default value.
+        ' Every failing line is skipped and execution continues. An empty cell gives an empty
+        ' field, and the date fields and L24 keep their defaults when their cell cannot be assigned.
         On Error Resume Next
         Dim c, Sql1 As String
         Dim i, x As Integer
@@ -218,19 +222,19 @@ Partial Public Class Form1
             ' Cells are read by position from the current row, in the same order as the ANAGRAFEP
             ' INSERT column list, so columns 0 to 14 must keep that order.
             i = DataGridView5.CurrentRow.Index
-            L23.Text = DataGridView5.Item(0, i).Value
-            T6.Text = DataGridView5.Item(1, i).Value
-            T1.Text = DataGridView5.Item(2, i).Value
-            Cbo11.Text = DataGridView5.Item(3, i).Value
-            Cbo13.Text = DataGridView5.Item(4, i).Value
-            Cbo14.Text = DataGridView5.Item(5, i).Value
-            T2.Text = DataGridView5.Item(6, i).Value
-            T3.Text = DataGridView5.Item(7, i).Value
+            L23.Text = DataGridView5.Item(0, i).Value & ""
+            T6.Text = DataGridView5.Item(1, i).Value & ""
+            T1.Text = DataGridView5.Item(2, i).Value & ""
+            Cbo11.Text = DataGridView5.Item(3, i).Value & ""
+            Cbo13.Text = DataGridView5.Item(4, i).Value & ""
+            Cbo14.Text = DataGridView5.Item(5, i).Value & ""
+            T2.Text = DataGridView5.Item(6, i).Value & ""
+            T3.Text = DataGridView5.Item(7, i).Value & ""
             M6.Text = DataGridView5.Item(8, i).Value
-            Cbo15.Text = DataGridView5.Item(9, i).Value
-            T4.Text = DataGridView5.Item(10, i).Value
-            Cbo16.Text = DataGridView5.Item(11, i).Value
-            T5.Text = DataGridView5.Item(12, i).Value
+            Cbo15.Text = DataGridView5.Item(9, i).Value & ""
+            T4.Text = DataGridView5.Item(10, i).Value & ""
+            Cbo16.Text = DataGridView5.Item(11, i).Value & ""
+            T5.Text = DataGridView5.Item(12, i).Value & ""
             L24.Text = DataGridView5.Item(13, i).Value
             M7.Text = DataGridView5.Item(14, i).Value
             Panel6.Visible = False
@@ -267,26 +271,26 @@ Partial Public Class Form1
             M10.Text = sDate
 
             i = DataGridView5.CurrentRow.Index
-            L25.Text = DataGridView5.Item(0, i).Value
-            T7.Text = DataGridView5.Item(1, i).Value
-            T8.Text = DataGridView5.Item(2, i).Value
-            Cbo17.Text = DataGridView5.Item(3, i).Value
-            Cbo18.Text = DataGridView5.Item(4, i).Value
-            Cbo19.Text = DataGridView5.Item(5, i).Value
-            T9.Text = DataGridView5.Item(6, i).Value
-            T10.Text = DataGridView5.Item(7, i).Value
+            L25.Text = DataGridView5.Item(0, i).Value & ""
+            T7.Text = DataGridView5.Item(1, i).Value & ""
+            T8.Text = DataGridView5.Item(2, i).Value & ""
+            Cbo17.Text = DataGridView5.Item(3, i).Value & ""
+            Cbo18.Text = DataGridView5.Item(4, i).Value & ""
+            Cbo19.Text = DataGridView5.Item(5, i).Value & ""
+            T9.Text = DataGridView5.Item(6, i).Value & ""
+            T10.Text = DataGridView5.Item(7, i).Value & ""
             M8.Text = DataGridView5.Item(8, i).Value
-            Cbo20.Text = DataGridView5.Item(9, i).Value
-            T11.Text = DataGridView5.Item(10, i).Value
-            T12.Text = DataGridView5.Item(11, i).Value
-            Cbo21.Text = DataGridView5.Item(12, i).Value
-            Cbo22.Text = DataGridView5.Item(13, i).Value
-            Cbo23.Text = DataGridView5.Item(14, i).Value
+            Cbo20.Text = DataGridView5.Item(9, i).Value & ""
+            T11.Text = DataGridView5.Item(10, i).Value & ""
+            T12.Text = DataGridView5.Item(11, i).Value & ""
+            Cbo21.Text = DataGridView5.Item(12, i).Value & ""
+            Cbo22.Text = DataGridView5.Item(13, i).Value & ""
+            Cbo23.Text = DataGridView5.Item(14, i).Value & ""
             M9.Text = DataGridView5.Item(15, i).Value
-            L26.Text = DataGridView5.Item(16, i).Value
-            Cbo24.Text = DataGridView5.Item(17, i).Value
+            L26.Text = DataGridView5.Item(16, i).Value & ""
+            Cbo24.Text = DataGridView5.Item(17, i).Value & ""
             M11.Text = DataGridView5.Item(18, i).Value
-            T13.Text = DataGridView5.Item(19, i).Value
+            T13.Text = DataGridView5.Item(19, i).Value & ""
             M10.Text = DataGridView5.Item(20, i).Value
             Panel6.Visible = True
             DataGridView5.CancelEdit()
@@ -324,19 +328,19 @@ Partial Public Class Form1
             M7.Text = sDate
             M6.Text = "00/00/0000"
             i = DataGridView6.CurrentRow.Index
-            L23.Text = DataGridView6.Item(0, i).Value
-            T6.Text = DataGridView6.Item(1, i).Value
-            T1.Text = DataGridView6.Item(2, i).Value
-            Cbo11.Text = DataGridView6.Item(3, i).Value
-            Cbo13.Text = DataGridView6.Item(4, i).Value
-            Cbo14.Text = DataGridView6.Item(5, i).Value
-            T2.Text = DataGridView6.Item(6, i).Value
-            T3.Text = DataGridView6.Item(7, i).Value
+            L23.Text = DataGridView6.Item(0, i).Value & ""
+            T6.Text = DataGridView6.Item(1, i).Value & ""
+            T1.Text = DataGridView6.Item(2, i).Value & ""
+            Cbo11.Text = DataGridView6.Item(3, i).Value & ""
+            Cbo13.Text = DataGridView6.Item(4, i).Value & ""
+            Cbo14.Text = DataGridView6.Item(5, i).Value & ""
+            T2.Text = DataGridView6.Item(6, i).Value & ""
+            T3.Text = DataGridView6.Item(7, i).Value & ""
             M6.Text = DataGridView6.Item(8, i).Value
-            Cbo15.Text = DataGridView6.Item(9, i).Value
-            T4.Text = DataGridView6.Item(10, i).Value
-            Cbo16.Text = DataGridView6.Item(11, i).Value
-            T5.Text = DataGridView6.Item(12, i).Value
+            Cbo15.Text = DataGridView6.Item(9, i).Value & ""
+            T4.Text = DataGridView6.Item(10, i).Value & ""
+            Cbo16.Text = DataGridView6.Item(11, i).Value & ""
+            T5.Text = DataGridView6.Item(12, i).Value & ""
             L24.Text = DataGridView6.Item(13, i).Value
             M7.Text = DataGridView6.Item(14, i).Value
             T6.Focus()
