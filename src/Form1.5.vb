@@ -237,8 +237,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DataGridView2_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
-        ' Any failing step is skipped and the next one runs. If CurrentRow is Nothing, or a cell
-        ' cannot be converted to text, the affected controls keep their previous contents.
+        ' Any failing step is skipped and the next one runs. If CurrentRow is Nothing the controls
+        ' keep their previous contents; an empty cell gives an empty control.
         On Error Resume Next
         If Cmd2.Text = "Aggiorna" Or Cmd2.Text = "Elimina" Then
 
@@ -250,12 +250,12 @@ Partial Public Class Form1
             ' Columns 0 to 5 go into the controls that Cmd2_Click writes to ID, ID_SOGGETTO,
             ' DENOMINAZIONE, CODICE_FISCALE, PARTITA_IVA and DATA. The grid's column order must
             ' follow that sequence.
-            L11.Text = DataGridView2.Item(0, rowindex).Value
-            L10.Text = DataGridView2.Item(1, rowindex).Value
-            Cbo5.Text = DataGridView2.Item(2, rowindex).Value
-            L12.Text = DataGridView2.Item(3, rowindex).Value
-            L13.Text = DataGridView2.Item(4, rowindex).Value
-            M2.Text = DataGridView2.Item(5, rowindex).Value
+            L11.Text = DataGridView2.Item(0, rowindex).Value & ""
+            L10.Text = DataGridView2.Item(1, rowindex).Value & ""
+            Cbo5.Text = DataGridView2.Item(2, rowindex).Value & ""
+            L12.Text = DataGridView2.Item(3, rowindex).Value & ""
+            L13.Text = DataGridView2.Item(4, rowindex).Value & ""
+            M2.Text = DataGridView2.Item(5, rowindex).Value & ""
             DataGridView2.CancelEdit()
             ' The grid is emptied once a row is picked, so a later click cannot overwrite the
             ' loaded entry. It is filled again when the mode checkbox is unchecked or after an
@@ -703,8 +703,8 @@ Partial Public Class Form1
             Dim rowindex As Integer
             rowindex = DataGridView3.CurrentRow.Index
 
-            L17.Text = DataGridView3.Item(0, rowindex).Value
-            L16.Text = DataGridView3.Item(1, rowindex).Value
+            L17.Text = DataGridView3.Item(0, rowindex).Value & ""
+            L16.Text = DataGridView3.Item(1, rowindex).Value & ""
             ' Cells 3 to 6 are read first, because setting Cbo6 to another type empties the grid.
             ' The subject type is set next so Cbo7's list for that type is loaded before its text
             ' is filled in.
@@ -712,7 +712,7 @@ Partial Public Class Form1
             Dim Codice As Object = DataGridView3.Item(4, rowindex).Value
             Dim Dal As Object = DataGridView3.Item(5, rowindex).Value
             Dim Al As Object = DataGridView3.Item(6, rowindex).Value
-            Cbo6.Text = DataGridView3.Item(2, rowindex).Value
+            Cbo6.Text = DataGridView3.Item(2, rowindex).Value & ""
             If Cbo6.Text = "S" Then
                 Call CaricaSoggettoSocieta()
             End If
@@ -720,10 +720,10 @@ Partial Public Class Form1
                 Call CaricaSoggetto()
             End If
 
-            Cbo7.Text = Soggetto
-            L18.Text = Codice
-            M3.Text = Dal
-            M4.Text = Al
+            Cbo7.Text = Soggetto & ""
+            L18.Text = Codice & ""
+            M3.Text = Dal & ""
+            M4.Text = Al & ""
             Panel3.Visible = True
             Cbo7.Focus()
 

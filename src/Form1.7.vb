@@ -250,11 +250,11 @@ Partial Public Class Form1
 
             ' Column indexes follow the SELECT in C32/C33: 0 ID, 2 ID_SOGGETTO, 3 DENOMINAZIONE, 4
             ' CODICE_FISCALE, 6 SCADENZA.
-            L20.Text = DataGridView4.Item(0, dg).Value
-            L19.Text = DataGridView4.Item(2, dg).Value
-            Cbo9.Text = DataGridView4.Item(3, dg).Value
-            L21.Text = DataGridView4.Item(4, dg).Value
-            M5.Text = DataGridView4.Item(6, dg).Value
+            L20.Text = DataGridView4.Item(0, dg).Value & ""
+            L19.Text = DataGridView4.Item(2, dg).Value & ""
+            Cbo9.Text = DataGridView4.Item(3, dg).Value & ""
+            L21.Text = DataGridView4.Item(4, dg).Value & ""
+            M5.Text = DataGridView4.Item(6, dg).Value & ""
             Panel4.Visible = True
 
 
