@@ -64,6 +64,9 @@ Public Class DiarioTests
             Assert.Equal("Prima", f.T1.Text)
             Assert.False(f.DataGridView1.Visible)
             f.T1.Text = "Prima, corretta"
+            f.T2.Text = "999999,99"
+            Raise(f.T2, "OnLostFocus")
+            Assert.Equal("999.999,99", f.T2.Text)
             f.T2.Text = "1.234,50"
             Answer(DialogResult.Yes, DialogResult.OK)
             f.Cmd1.PerformClick()
@@ -81,6 +84,9 @@ Public Class DiarioTests
             Add(f, New Date(2026, 1, 20), "Prima", "ROSSI", "ALFA", "10")
             Add(f, New Date(2026, 2, 1), "Seconda", "BIANCHI", "BETA", "20")
             f.CollectionToolStripMenuItem.PerformClick()
+            Answer(DialogResult.Yes)
+            f.Cmd1.PerformClick()
+            Assert.Equal(2, Query("SELECT * FROM Diario").Rows.Count)
             ClickCell(f.DataGridView1, 2, 0)
             Answer(DialogResult.Yes, DialogResult.OK)
             f.Cmd1.PerformClick()

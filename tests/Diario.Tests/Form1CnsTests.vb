@@ -128,8 +128,11 @@ Public Class Form1CnsTests
             f.Cbo2.Text = "S"
             Answer(DialogResult.Yes, DialogResult.OK)
             f.Cmd1.PerformClick()
-            Assert.Contains("7|VERDI ANNA|S|3", Rows("SELECT NCarta, Nominativo, Gestito, ID_Soggetto FROM Carta"))
+            Assert.Equal({"12|ROSSI MARIO|S|1", "7|VERDI ANNA|S|3", "9|NERI PAOLO|S|4"}, Rows("SELECT NCarta, Nominativo, Gestito, ID_Soggetto FROM Carta ORDER BY ID"))
             Assert.Empty(Query("SELECT * FROM ProgrCarta").Rows)
+            f.C1.Checked = True
+            ClickCell(f.DataGridView1, 1, 0)
+            Assert.False(f.Panel1.Visible)
         End Using
     End Sub
 

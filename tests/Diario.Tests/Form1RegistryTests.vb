@@ -96,6 +96,14 @@ Public Class Form1RegistryTests
             Assert.False(f.Panel5.Visible)
             Assert.True(f.Panel6.Visible)
             Assert.Equal("BETA SPA", f.T7.Text)
+            For Each row In {1, 0}
+                f.C39.Checked = False
+                f.C39.Checked = True
+                Pick(f.Cbo10, "P")
+                ClickCell(f.DataGridView5, 1, row)
+            Next
+            Assert.Equal("BIANCHI LUCA", f.T6.Text)
+            Assert.Equal("", f.T1.Text)
         End Using
     End Sub
 
