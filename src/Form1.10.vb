@@ -13,7 +13,15 @@ Partial Public Class Form1
     ''' True while the focus is inside the page. Mono raises a TabPage's Enter again at every focus
     ''' change between its controls; the page is reset only when the focus comes in from outside.
     ''' </summary>
-    Dim DentroTabPage7, DentroTabPage8 As Boolean
+    Dim DentroTabPage1, DentroTabPage3, DentroTabPage7, DentroTabPage8 As Boolean
+
+    Private Sub TabPage1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Leave
+        DentroTabPage1 = False
+    End Sub
+
+    Private Sub TabPage3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Leave
+        DentroTabPage3 = False
+    End Sub
 
     Private Sub TabPage7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage7.Leave
         DentroTabPage7 = False

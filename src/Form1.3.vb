@@ -68,6 +68,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabPage1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
+        If DentroTabPage1 Then Exit Sub
+        DentroTabPage1 = True
         AggiornaDatagridview1()
         Cbo4.Visible = True
     End Sub

@@ -500,6 +500,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabPage3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
+        If DentroTabPage3 Then Exit Sub
+        DentroTabPage3 = True
         AggiornaDatagridview2()
     End Sub
 

@@ -118,8 +118,10 @@ Public Class Form1CnsTests
         Using f = Open()
             f.TipiCollectionToolStripMenuItem.PerformClick()
             f.C8.Checked = True
+            f.Cbo4.Focus()
             f.Cbo4.SelectedIndex = f.Cbo4.Items.IndexOf("VERDI ANNA")
             Assert.Equal({"VERDI ANNA"}, Column(f.DataGridView1, 2))
+            f.DataGridView1.Focus()
             ClickCell(f.DataGridView1, 2, 0)
             Assert.True(f.Panel1.Visible)
             Assert.Equal("3", f.L1.Text)
