@@ -33,13 +33,13 @@ Partial Class Diario
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EsciToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ArchivioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TipiCollectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CollectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GestioneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InserisciToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ModificaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EliminaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RicercaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PerAssociazioneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PerGruppoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UtilitàToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CompattaDataBaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripSeparator()
@@ -140,7 +140,7 @@ Partial Class Diario
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ArchivioToolStripMenuItem, Me.ToolStripMenuItem1, Me.UtilitàToolStripMenuItem, Me.ToolStripMenuItem3, Me.ContattoVuiaEmailTorroriogmailcomToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.GestioneToolStripMenuItem, Me.RicercaToolStripMenuItem, Me.UtilitàToolStripMenuItem, Me.ToolStripMenuItem3, Me.ContattoVuiaEmailTorroriogmailcomToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1066, 24)
@@ -161,49 +161,49 @@ Partial Class Diario
         Me.EsciToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
         Me.EsciToolStripMenuItem.Text = "Esci"
         '
-        'ArchivioToolStripMenuItem
+        'GestioneToolStripMenuItem
         '
-        Me.ArchivioToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.TipiCollectionToolStripMenuItem, Me.CollectionToolStripMenuItem})
-        Me.ArchivioToolStripMenuItem.Name = "ArchivioToolStripMenuItem"
-        Me.ArchivioToolStripMenuItem.Size = New System.Drawing.Size(65, 20)
-        Me.ArchivioToolStripMenuItem.Text = "Gestione"
+        Me.GestioneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InserisciToolStripMenuItem, Me.ModificaToolStripMenuItem, Me.EliminaToolStripMenuItem})
+        Me.GestioneToolStripMenuItem.Name = "GestioneToolStripMenuItem"
+        Me.GestioneToolStripMenuItem.Size = New System.Drawing.Size(65, 20)
+        Me.GestioneToolStripMenuItem.Text = "Gestione"
         '
-        'ToolStripMenuItem2
+        'InserisciToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(121, 22)
-        Me.ToolStripMenuItem2.Text = "Inserisci"
+        Me.InserisciToolStripMenuItem.Name = "InserisciToolStripMenuItem"
+        Me.InserisciToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
+        Me.InserisciToolStripMenuItem.Text = "Inserisci"
         '
-        'TipiCollectionToolStripMenuItem
+        'ModificaToolStripMenuItem
         '
-        Me.TipiCollectionToolStripMenuItem.Name = "TipiCollectionToolStripMenuItem"
-        Me.TipiCollectionToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
-        Me.TipiCollectionToolStripMenuItem.Text = "Modifica"
+        Me.ModificaToolStripMenuItem.Name = "ModificaToolStripMenuItem"
+        Me.ModificaToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
+        Me.ModificaToolStripMenuItem.Text = "Modifica"
         '
-        'CollectionToolStripMenuItem
+        'EliminaToolStripMenuItem
         '
-        Me.CollectionToolStripMenuItem.Name = "CollectionToolStripMenuItem"
-        Me.CollectionToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
-        Me.CollectionToolStripMenuItem.Text = "Elimina"
+        Me.EliminaToolStripMenuItem.Name = "EliminaToolStripMenuItem"
+        Me.EliminaToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
+        Me.EliminaToolStripMenuItem.Text = "Elimina"
         '
-        'ToolStripMenuItem1
+        'RicercaToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem6, Me.ToolStripMenuItem7})
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(57, 20)
-        Me.ToolStripMenuItem1.Text = "Ricerca"
+        Me.RicercaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PerAssociazioneToolStripMenuItem, Me.PerGruppoToolStripMenuItem})
+        Me.RicercaToolStripMenuItem.Name = "RicercaToolStripMenuItem"
+        Me.RicercaToolStripMenuItem.Size = New System.Drawing.Size(57, 20)
+        Me.RicercaToolStripMenuItem.Text = "Ricerca"
         '
-        'ToolStripMenuItem6
+        'PerAssociazioneToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(162, 22)
-        Me.ToolStripMenuItem6.Text = "per Associazione"
+        Me.PerAssociazioneToolStripMenuItem.Name = "PerAssociazioneToolStripMenuItem"
+        Me.PerAssociazioneToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
+        Me.PerAssociazioneToolStripMenuItem.Text = "per Associazione"
         '
-        'ToolStripMenuItem7
+        'PerGruppoToolStripMenuItem
         '
-        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
-        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(162, 22)
-        Me.ToolStripMenuItem7.Text = "per Gruppo"
+        Me.PerGruppoToolStripMenuItem.Name = "PerGruppoToolStripMenuItem"
+        Me.PerGruppoToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
+        Me.PerGruppoToolStripMenuItem.Text = "per Gruppo"
         '
         'UtilitàToolStripMenuItem
         '
@@ -542,10 +542,10 @@ Partial Class Diario
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EsciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ArchivioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TipiCollectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CollectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GestioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InserisciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModificaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EliminaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UtilitàToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CompattaDataBaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
@@ -573,9 +573,9 @@ Partial Class Diario
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents T2 As System.Windows.Forms.TextBox
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RicercaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PerAssociazioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PerGruppoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Cbo4 As System.Windows.Forms.ComboBox
     Friend WithEvents Cbo3 As System.Windows.Forms.ComboBox

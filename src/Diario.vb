@@ -204,7 +204,7 @@ Public Class Diario
     End Sub
 
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub InserisciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InserisciToolStripMenuItem.Click
         TabControl2.Visible = True
         TabControl2.SelectedTab = TabPage1
         DataGridView1.Visible = True
@@ -226,7 +226,7 @@ Public Class Diario
         T1.Focus()
     End Sub
 
-    Private Sub ArchivioToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ArchivioToolStripMenuItem.Click
+    Private Sub GestioneToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GestioneToolStripMenuItem.Click
 
     End Sub
 
@@ -284,7 +284,7 @@ Err_Reload:
 
     End Sub
 
-    Private Sub TipiCollectionToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TipiCollectionToolStripMenuItem.Click
+    Private Sub ModificaToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles ModificaToolStripMenuItem.Click
         TabControl2.Visible = True
         TabControl2.SelectedTab = TabPage1
         Cmd1.Text = "Aggiorna"
@@ -304,7 +304,7 @@ Err_Reload:
         T1.Focus()
     End Sub
 
-    Private Sub CollectionToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles CollectionToolStripMenuItem.Click
+    Private Sub EliminaToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles EliminaToolStripMenuItem.Click
         TabControl2.Visible = True
         TabControl2.SelectedTab = TabPage1
         ' Delete mode changes only the grid height and keeps the location left by the previous
@@ -498,9 +498,9 @@ Err_Reload:
 
     ''' <summary>
     ''' Search by associate: Cbo4 is emptied so that only the associate list offers choices.
-    ''' ToolStripMenuItem7 is the same for groups.
+    ''' PerGruppoToolStripMenuItem is the same for groups.
     ''' </summary>
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub PerAssociazioneToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PerAssociazioneToolStripMenuItem.Click
         Panel2.Visible = True
         TabControl2.Visible = False
         Panel1.Visible = False
@@ -512,7 +512,7 @@ Err_Reload:
         Cbo3.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub RicercaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RicercaToolStripMenuItem.Click
 
     End Sub
 
@@ -523,7 +523,7 @@ Err_Reload:
         Panel2.Visible = False
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub PerGruppoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PerGruppoToolStripMenuItem.Click
         Panel2.Visible = True
         TabControl2.Visible = False
         Panel1.Visible = False

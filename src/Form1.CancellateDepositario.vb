@@ -373,7 +373,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub GenereFilmToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GenereFilmToolStripMenuItem.Click
+    Private Sub DepositarioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DepositarioToolStripMenuItem.Click
 
         TabControl2.Visible = True
         TabControl2.SelectedTab = TabPage2

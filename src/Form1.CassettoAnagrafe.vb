@@ -338,7 +338,7 @@ Partial Public Class Form1
     ''' Opens the registry tab with no mode selected. Unchecking C38, C39 or C40 runs their
     ''' handlers, which hide the panels and clear the fields.
     ''' </summary>
-    Private Sub GesioneAnagrafeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GesioneAnagrafeToolStripMenuItem.Click
+    Private Sub GestioneAnagrafeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GestioneAnagrafeToolStripMenuItem.Click
         TabControl2.Visible = True
 
         TabControl2.SelectedTab = TabPage7

@@ -375,7 +375,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CollectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollectionToolStripMenuItem.Click
+    Private Sub SocietaCancellateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocietaCancellateToolStripMenuItem.Click
         TabControl2.Visible = True
         TabControl2.SelectedTab = TabPage3
         Dim Oggi As Date = DateTime.Today()
@@ -384,7 +384,7 @@ Partial Public Class Form1
         M2.Text = Oggi
     End Sub
 
-    Private Sub TipiCollectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TipiCollectionToolStripMenuItem.Click
+    Private Sub GestioneCNSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GestioneCNSToolStripMenuItem.Click
         TabControl2.Visible = True
         TabControl2.SelectedTab = TabPage1
         AggiornaDatagridview1()

@@ -30,7 +30,7 @@ Partial Class Form1
     Friend WithEvents C38 As System.Windows.Forms.CheckBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents C34 As System.Windows.Forms.CheckBox
-    Friend WithEvents GesioneAnagrafeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GestioneAnagrafeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataGridView5 As System.Windows.Forms.DataGridView
     Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Panel5 As System.Windows.Forms.Panel

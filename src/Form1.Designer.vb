@@ -18,12 +18,12 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EsciToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ArchivioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GesioneAnagrafeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TipiCollectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CollectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GenereFilmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TabelleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InterrogazioniToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GestioneAnagrafeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GestioneCNSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SocietaCancellateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DepositarioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.CassettoFiscaleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UtilitàToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -355,7 +355,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ArchivioToolStripMenuItem, Me.UtilitàToolStripMenuItem, Me.ToolStripMenuItem3})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.TabelleToolStripMenuItem, Me.UtilitàToolStripMenuItem, Me.ToolStripMenuItem3})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1373, 24)
@@ -376,43 +376,43 @@ Partial Class Form1
         Me.EsciToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
         Me.EsciToolStripMenuItem.Text = "Esci"
         '
-        'ArchivioToolStripMenuItem
+        'TabelleToolStripMenuItem
         '
-        Me.ArchivioToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.GesioneAnagrafeToolStripMenuItem, Me.TipiCollectionToolStripMenuItem, Me.CollectionToolStripMenuItem, Me.GenereFilmToolStripMenuItem, Me.ToolStripMenuItem1, Me.CassettoFiscaleToolStripMenuItem})
-        Me.ArchivioToolStripMenuItem.Name = "ArchivioToolStripMenuItem"
-        Me.ArchivioToolStripMenuItem.Size = New System.Drawing.Size(57, 20)
-        Me.ArchivioToolStripMenuItem.Text = "Tabelle"
+        Me.TabelleToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InterrogazioniToolStripMenuItem, Me.GestioneAnagrafeToolStripMenuItem, Me.GestioneCNSToolStripMenuItem, Me.SocietaCancellateToolStripMenuItem, Me.DepositarioToolStripMenuItem, Me.ToolStripMenuItem1, Me.CassettoFiscaleToolStripMenuItem})
+        Me.TabelleToolStripMenuItem.Name = "TabelleToolStripMenuItem"
+        Me.TabelleToolStripMenuItem.Size = New System.Drawing.Size(57, 20)
+        Me.TabelleToolStripMenuItem.Text = "Tabelle"
         '
-        'ToolStripMenuItem2
+        'InterrogazioniToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(229, 22)
-        Me.ToolStripMenuItem2.Text = "Interrogazioni"
+        Me.InterrogazioniToolStripMenuItem.Name = "InterrogazioniToolStripMenuItem"
+        Me.InterrogazioniToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
+        Me.InterrogazioniToolStripMenuItem.Text = "Interrogazioni"
         '
-        'GesioneAnagrafeToolStripMenuItem
+        'GestioneAnagrafeToolStripMenuItem
         '
-        Me.GesioneAnagrafeToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.GesioneAnagrafeToolStripMenuItem.Name = "GesioneAnagrafeToolStripMenuItem"
-        Me.GesioneAnagrafeToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
-        Me.GesioneAnagrafeToolStripMenuItem.Text = "Gesione Anagrafe"
+        Me.GestioneAnagrafeToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.GestioneAnagrafeToolStripMenuItem.Name = "GestioneAnagrafeToolStripMenuItem"
+        Me.GestioneAnagrafeToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
+        Me.GestioneAnagrafeToolStripMenuItem.Text = "Gesione Anagrafe"
         '
-        'TipiCollectionToolStripMenuItem
+        'GestioneCNSToolStripMenuItem
         '
-        Me.TipiCollectionToolStripMenuItem.Name = "TipiCollectionToolStripMenuItem"
-        Me.TipiCollectionToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
-        Me.TipiCollectionToolStripMenuItem.Text = "Gestione CNS"
+        Me.GestioneCNSToolStripMenuItem.Name = "GestioneCNSToolStripMenuItem"
+        Me.GestioneCNSToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
+        Me.GestioneCNSToolStripMenuItem.Text = "Gestione CNS"
         '
-        'CollectionToolStripMenuItem
+        'SocietaCancellateToolStripMenuItem
         '
-        Me.CollectionToolStripMenuItem.Name = "CollectionToolStripMenuItem"
-        Me.CollectionToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
-        Me.CollectionToolStripMenuItem.Text = "Società Cancellate"
+        Me.SocietaCancellateToolStripMenuItem.Name = "SocietaCancellateToolStripMenuItem"
+        Me.SocietaCancellateToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
+        Me.SocietaCancellateToolStripMenuItem.Text = "Società Cancellate"
         '
-        'GenereFilmToolStripMenuItem
+        'DepositarioToolStripMenuItem
         '
-        Me.GenereFilmToolStripMenuItem.Name = "GenereFilmToolStripMenuItem"
-        Me.GenereFilmToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
-        Me.GenereFilmToolStripMenuItem.Text = "Depositario scritture contabili"
+        Me.DepositarioToolStripMenuItem.Name = "DepositarioToolStripMenuItem"
+        Me.DepositarioToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
+        Me.DepositarioToolStripMenuItem.Text = "Depositario scritture contabili"
         '
         'ToolStripMenuItem1
         '

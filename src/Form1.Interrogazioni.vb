@@ -4,7 +4,7 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub InterrogazioniToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InterrogazioniToolStripMenuItem.Click
         TabControl2.Visible = True
         TabControl2.SelectedTab = TabPage8
     End Sub

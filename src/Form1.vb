@@ -27,10 +27,10 @@ Partial Public Class Form1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EsciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ArchivioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TipiCollectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CollectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GenereFilmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GestioneCNSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SocietaCancellateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DepositarioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents UtilitàToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CompattaDataBaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -157,7 +157,7 @@ Partial Public Class Form1
     Friend WithEvents Cbo25 As System.Windows.Forms.ComboBox
     Friend WithEvents C42 As System.Windows.Forms.CheckBox
     Friend WithEvents C41 As System.Windows.Forms.CheckBox
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InterrogazioniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents L51 As System.Windows.Forms.Label
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
 

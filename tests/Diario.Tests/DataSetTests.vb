@@ -13,7 +13,7 @@ Public Class DataSetTests
     <Fact>
     Public Sub TypedTablesReadWhatTheFormsStored()
         Using f = OpenForm1()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.C7.Checked = True
             f.Cbo1.SelectedIndex = f.Cbo1.Items.IndexOf("BIANCHI LUCA")
             f.Cbo2.SelectedIndex = 0
@@ -22,7 +22,7 @@ Public Class DataSetTests
             f.Cmd1.PerformClick()
             Using d As New Diario.Diario()
                 d.Show()
-                d.ToolStripMenuItem2.PerformClick()
+                d.InserisciToolStripMenuItem.PerformClick()
                 d.D1.Value = New Date(2026, 4, 2)
                 d.T1.Text = "Rinnovo"
                 d.Cbo1.Text = "Rossi"

@@ -12,7 +12,7 @@ Public Class DiarioTests
 
     ''' <summary>Gestione ▸ Inserisci, answered Yes.</summary>
     Private Shared Sub Add(f As Diario.Diario, day As Date, nota As String, associato As String, gruppo As String, importo As String)
-        f.ToolStripMenuItem2.PerformClick()
+        f.InserisciToolStripMenuItem.PerformClick()
         f.D1.Value = day
         f.T1.Text = nota
         f.Cbo1.Text = associato
@@ -46,7 +46,7 @@ Public Class DiarioTests
     <Fact>
     Public Sub InsertAnsweredNoStoresNothing()
         Using f = Open()
-            f.ToolStripMenuItem2.PerformClick()
+            f.InserisciToolStripMenuItem.PerformClick()
             f.T1.Text = "Nota"
             Answer(DialogResult.No)
             f.Cmd1.PerformClick()
@@ -59,7 +59,7 @@ Public Class DiarioTests
         Using f = Open()
             Add(f, New Date(2026, 1, 20), "Prima", "ROSSI", "ALFA", "10")
             Add(f, New Date(2026, 2, 1), "Seconda", "BIANCHI", "BETA", "20")
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.ModificaToolStripMenuItem.PerformClick()
             ClickCell(f.DataGridView1, 2, 1)
             Assert.Equal("Prima", f.T1.Text)
             Assert.False(f.DataGridView1.Visible)
@@ -83,7 +83,7 @@ Public Class DiarioTests
         Using f = Open()
             Add(f, New Date(2026, 1, 20), "Prima", "ROSSI", "ALFA", "10")
             Add(f, New Date(2026, 2, 1), "Seconda", "BIANCHI", "BETA", "20")
-            f.CollectionToolStripMenuItem.PerformClick()
+            f.EliminaToolStripMenuItem.PerformClick()
             Answer(DialogResult.Yes)
             f.Cmd1.PerformClick()
             Assert.Equal(2, Query("SELECT * FROM Diario").Rows.Count)
@@ -100,7 +100,7 @@ Public Class DiarioTests
             Add(f, New Date(2026, 1, 20), "Prima", "ROSSI", "ALFA", "10")
             Add(f, New Date(2026, 2, 1), "Seconda", "BIANCHI", "ALFA", "20")
             Add(f, New Date(2026, 3, 1), "Terza", "ROSSI", "BETA", "30")
-            f.ToolStripMenuItem6.PerformClick()
+            f.PerAssociazioneToolStripMenuItem.PerformClick()
             f.Cbo3.SelectedIndex = f.Cbo3.Items.IndexOf("ROSSI")
             Pump()
             Assert.Same(f.TabPage2, f.TabControl2.SelectedTab)
@@ -115,7 +115,7 @@ Public Class DiarioTests
             Add(f, New Date(2026, 1, 20), "Prima", "ROSSI", "ALFA", "10")
             Add(f, New Date(2026, 2, 1), "Seconda", "BIANCHI", "ALFA", "20")
             Add(f, New Date(2026, 3, 1), "Terza", "ROSSI", "BETA", "30")
-            f.ToolStripMenuItem7.PerformClick()
+            f.PerGruppoToolStripMenuItem.PerformClick()
             f.Cbo4.SelectedIndex = f.Cbo4.Items.IndexOf("ALFA")
             Pump()
             Assert.Equal({"Seconda", "Prima"}, Column(Report(f), 2))

@@ -26,7 +26,7 @@ Public Class Form1CnsTests
             Pump()
             Assert.Equal({"Chiudi: Chiudere il Programma?", "Chiudi: Chiudere il Programma?"}, Shown)
             Assert.True(f.Visible)
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             Assert.True(f.TabControl2.Visible)
             f.ToolStripButton6.PerformClick()
             Assert.False(f.TabControl2.Visible)
@@ -36,7 +36,7 @@ Public Class Form1CnsTests
     <Fact>
     Public Sub CardListsFilterAndSort()
         Using f = Open()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             Assert.Equal(3, f.DataGridView1.Rows.Count)
             f.C1.Checked = True
             Assert.Equal({"5", "9", "12"}, Column(f.DataGridView1, 0))
@@ -57,7 +57,7 @@ Public Class Form1CnsTests
     <Fact>
     Public Sub InsertStoresACardForTheChosenPersonWithTheNextNumber()
         Using f = Open()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.C7.Checked = True
             Assert.True(f.Panel1.Visible)
             Assert.Equal("13", f.Cbo3.Text)
@@ -76,7 +76,7 @@ Public Class Form1CnsTests
     <Fact>
     Public Sub InsertRefusesAPersonWithACardAndEmptyFields()
         Using f = Open()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.C7.Checked = True
             f.Cbo1.SelectedIndex = f.Cbo1.Items.IndexOf("ROSSI MARIO")
             f.Cbo2.SelectedIndex = 0
@@ -103,7 +103,7 @@ Public Class Form1CnsTests
     <Fact>
     Public Sub InvalidExpiryDateIsRefused()
         Using f = Open()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.C7.Checked = True
             f.M1.Text = "31/02/2026"
             Answer(DialogResult.OK)
@@ -116,7 +116,7 @@ Public Class Form1CnsTests
     <Fact>
     Public Sub ModifyStoresTheEditedCardAndTakesItsNumberFromThePool()
         Using f = Open()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.C8.Checked = True
             f.Cbo4.Focus()
             f.Cbo4.SelectedIndex = f.Cbo4.Items.IndexOf("VERDI ANNA")
@@ -141,7 +141,7 @@ Public Class Form1CnsTests
     <Fact>
     Public Sub DeleteReturnsTheNumberToThePoolThatC10Offers()
         Using f = Open()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.C9.Checked = True
             f.Cbo4.SelectedIndex = f.Cbo4.Items.IndexOf("ROSSI MARIO")
             ClickCell(f.DataGridView1, 2, 0)
@@ -158,7 +158,7 @@ Public Class Form1CnsTests
     <Fact>
     Public Sub PrintsSelectTheirCardsAndUntickingShowsAllManaged()
         Using f = Open()
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.TabControl2.SelectedTab = f.TabPage5
             f.C11.Checked = True
             Assert.Equal({"ROSSI MARIO"}, Report(f.ReportViewer1, "NOMINATIVO"))

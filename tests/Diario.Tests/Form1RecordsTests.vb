@@ -12,7 +12,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub DeletedCompanyInsertStoresTheChosenCompany()
         Using f = OpenForm1("INSERT INTO Cancella (ID_Soggetto, Denominazione, Codice_Fiscale, Partita_IVA, Data) VALUES (2, 'BETA SPA', '07654320963', '07654320963', '01/02/2026')")
-            f.CollectionToolStripMenuItem.PerformClick()
+            f.SocietaCancellateToolStripMenuItem.PerformClick()
             Assert.Equal({"BETA SPA"}, Column(f.DataGridView2, 2))
             f.C17.Checked = True
             Assert.True(f.Panel2.Visible)
@@ -36,7 +36,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub DeletedCompanyInsertRefusesAListedCompanyAndEmptyFields()
         Using f = OpenForm1("INSERT INTO Cancella (ID_Soggetto, Denominazione, Codice_Fiscale, Partita_IVA, Data) VALUES (2, 'BETA SPA', '07654320963', '07654320963', '01/02/2026')")
-            f.CollectionToolStripMenuItem.PerformClick()
+            f.SocietaCancellateToolStripMenuItem.PerformClick()
             f.C17.Checked = True
             Answer(DialogResult.OK)
             f.Cmd2.PerformClick()
@@ -57,7 +57,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub DeletedCompanyModifyAndDelete()
         Using f = OpenForm1("INSERT INTO Cancella (ID_Soggetto, Denominazione, Codice_Fiscale, Partita_IVA, Data) VALUES (2, 'BETA SPA', '07654320963', '07654320963', '01/02/2026'), (1, 'ALFA SRL', '01234560157', '01234560157', '01/01/2026')")
-            f.CollectionToolStripMenuItem.PerformClick()
+            f.SocietaCancellateToolStripMenuItem.PerformClick()
             f.C18.Checked = True
             ClickCell(f.DataGridView2, 2, 1)
             Assert.Equal("BETA SPA", f.Cbo5.Text)
@@ -77,7 +77,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub CustodianInsertForAPersonAndACompany()
         Using f = OpenForm1()
-            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.DepositarioToolStripMenuItem.PerformClick()
             f.C24.Checked = True
             Pick(f.Cbo6, "P")
             Pick(f.Cbo7, "ROSSI MARIO")
@@ -102,7 +102,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub CustodianInsertRefusesAnEmptyStartDate()
         Using f = OpenForm1()
-            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.DepositarioToolStripMenuItem.PerformClick()
             f.C24.Checked = True
             Pick(f.Cbo6, "P")
             Pick(f.Cbo7, "ROSSI MARIO")
@@ -119,7 +119,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub CustodianListsMarkActiveAndCeasedAndPrintThem()
         Using f = OpenForm1(Custodians)
-            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.DepositarioToolStripMenuItem.PerformClick()
             f.C26.Checked = True
             f.C20.Checked = True
             Assert.False(f.C26.Checked)
@@ -136,7 +136,7 @@ Public Class Form1RecordsTests
             f.C23.Checked = True
             Assert.Equal({"BETA SPA"}, Report(f.ReportViewer3, "SOGGETTO"))
             f.C26.Checked = True
-            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.DepositarioToolStripMenuItem.PerformClick()
             Assert.False(f.C26.Checked)
             Assert.False(f.ReportViewer3.Visible)
         End Using
@@ -145,10 +145,10 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub CustodianModifyAfterACardInsertAndDelete()
         Using f = OpenForm1(Custodians)
-            f.TipiCollectionToolStripMenuItem.PerformClick()
+            f.GestioneCNSToolStripMenuItem.PerformClick()
             f.C7.Checked = True
             f.C7.Checked = False
-            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.DepositarioToolStripMenuItem.PerformClick()
             f.C25.Checked = True
             ClickCell(f.DataGridView3, 3, 1)
             Assert.Equal("ROSSI MARIO", f.Cbo7.Text)
@@ -168,7 +168,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub CustodianModifyOfAPersonAfterACompanyInsertKeepsThePersonsData()
         Using f = OpenForm1(Custodians, "DELETE FROM DEPOSITARIO WHERE TIPO = 'S'")
-            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.DepositarioToolStripMenuItem.PerformClick()
             f.C24.Checked = True
             Pick(f.Cbo6, "S")
             Pick(f.Cbo7, "BETA SPA")
@@ -204,7 +204,7 @@ Public Class Form1RecordsTests
     <Fact>
     Public Sub TaxDrawerInsertForAPersonAndACompany()
         Using f = OpenForm1(Custodians)
-            f.GenereFilmToolStripMenuItem.PerformClick()
+            f.DepositarioToolStripMenuItem.PerformClick()
             f.C20.Checked = True
             f.CassettoFiscaleToolStripMenuItem.PerformClick()
             f.C31.Checked = True

@@ -10,7 +10,7 @@ Public Class Form1RegistryTests
 
     ''' <summary>Tabelle ▸ Gesione Anagrafe, a mode box and a subject type.</summary>
     Private Shared Sub Mode(f As Diario.Form1, box As CheckBox, type As String)
-        f.GesioneAnagrafeToolStripMenuItem.PerformClick()
+        f.GestioneAnagrafeToolStripMenuItem.PerformClick()
         box.Focus()
         box.Checked = True
         Pick(f.Cbo10, type)
@@ -154,7 +154,7 @@ Public Class Form1RegistryTests
     <Fact>
     Public Sub PrintsShowManagedAndUnmanagedPersonsAndCompanies()
         Using f = OpenForm1()
-            f.GesioneAnagrafeToolStripMenuItem.PerformClick()
+            f.GestioneAnagrafeToolStripMenuItem.PerformClick()
             Assert.Equal("Visual. / Stampa  Società NGestite", f.C37.Text.Trim())
             f.C34.Checked = True
             Assert.True(f.ReportViewer5.Visible)
@@ -179,7 +179,7 @@ Public Class Form1RegistryTests
                             "INSERT INTO CASSETTOFISCALE (ID_Soggetto, Denominazione, Codice_Fiscale, Scadenza) VALUES (1, 'ROSSI MARIO', 'RSSMRA70A01H501U', " & Stored(New Date(2027, 2, 1)) & "), (1, 'ALFA SRL', '01234560157', " & Stored(New Date(2026, 9, 30)) & ")",
                             "INSERT INTO DEPOSITARIO (ID_SOGG, TIPO, SOGGETTO, DAL, AL, CESSATO) VALUES ('1', 'P', 'ROSSI MARIO', " & Stored(New Date(2020, 1, 1)) & ", '00/00/0000', 'N')",
                             "INSERT INTO ANAGRAFES (ID, Denominazione, Codice, Carica, ID_Pers) VALUES (3, 'DELTA SAS', '09998880011', 'SOCIO', '1')")
-            f.ToolStripMenuItem2.PerformClick()
+            f.InterrogazioniToolStripMenuItem.PerformClick()
             Assert.Same(f.TabPage8, f.TabControl2.SelectedTab)
             f.C41.Checked = True
             Pick(f.Cbo25, "ROSSI MARIO")
