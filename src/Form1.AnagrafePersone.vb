@@ -29,7 +29,7 @@ Partial Public Class Form1
 
         ' The duplicate check runs only when inserting with T2 filled, and it runs before the
         ' required-field check below.
-        If T2.Text <> "" And Cmd5.Text = "Inserisci" Then eRROREdUPLICAZIONEPERSONA()
+        If T2.Text <> "" And Cmd5.Text = "Inserisci" Then ErroreDuplicazionePersona()
         ' ID (L23), T6, Cbo16 and T2 are required for every action, including delete; if any one
         ' is empty the click does nothing further.
         If L23.Text = "" Or T6.Text = "" Or Cbo16.Text = "" Or T2.Text = "" Then
@@ -91,7 +91,7 @@ Partial Public Class Form1
                     ' These calls come after cn.Close, so they run with this connection already
                     ' closed.
                     OperazioneAnagraficaP()
-                    ProgressivoaNAGRAFEP()
+                    ProgressivoAnagrafeP()
                     T6.Text = "" : T1.Text = "" : Cbo11.Text = "" : Cbo13.Text = "" : Cbo14.Text = "" : T2.Text = "" : T3.Text = "" : M6.Text = "00/00/0000" : Cbo15.Text = "" : T4.Text = "" : Cbo16.Text = "" : L24.Text = "" : M7.Text = data
                     ' L24 is cleared with the other fields and then set back to "P", so the next
                     ' save still takes the person branch.
@@ -418,7 +418,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Puts the next numeric ID for ANAGRAFES into L25.
     ''' </summary>
-    Private Sub ProgressivoaNAGRAFES()
+    Private Sub ProgressivoAnagrafeS()
 
         Dim sQuery As String
         Dim cn As New OleDbConnection(ConnString)

@@ -61,7 +61,7 @@ Partial Public Class Form1
         If T9.Text <> "" And Cmd6.Text = "Inserisci" Then
             ' This runs before the required-field check. On a duplicate it clears T9 and other
             ' fields, so the check below then fails and nothing is inserted.
-            eRROREdUPLICAZIONESOCIETA()
+            ErroreDuplicazioneSocieta()
         End If
         If L25.Text = "" Or T7.Text = "" Or T8.Text = "" Or Cbo17.Text = "" Or T9.Text = "" Or Cbo24.Text = "" Then
 
@@ -116,7 +116,7 @@ Partial Public Class Form1
                     ' This must run while L25 still holds the saved ID, because its query filters
                     ' on L25.Text. The fields are cleared only afterwards.
                     OperazioneAnagraficaS()
-                    ProgressivoaNAGRAFES()
+                    ProgressivoAnagrafeS()
                     L25.Text = ""
                     T7.Text = ""
                     T8.Text = ""
@@ -384,7 +384,7 @@ Partial Public Class Form1
     ''' Checks the tax code in T2 against ANAGRAFEP. The code goes to LIKE as given, so % or _ in it
     ''' can match other codes.
     ''' </summary>
-    Private Sub eRROREdUPLICAZIONEPERSONA()
+    Private Sub ErroreDuplicazionePersona()
         'CONTROLLO SE  E' GIA' PRESENTE UNA STESSA DITTA -(Personalizzato per ogni tabella)
         Dim cmd As OleDbCommand
         Dim StrSql As String
@@ -412,7 +412,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Checks the tax code in T9 against ANAGRAFEs. Cmd6_Click calls it only in insert mode.
     ''' </summary>
-    Private Sub eRROREdUPLICAZIONESOCIETA()
+    Private Sub ErroreDuplicazioneSocieta()
         'CONTROLLO SE  E' GIA' PRESENTE UNA STESSA DITTA -(Personalizzato per ogni tabella)
         Dim cmd As OleDbCommand
         Dim StrSql As String
@@ -492,7 +492,7 @@ Partial Public Class Form1
                 Cbo24.Items.Clear()
                 Cbo24.Items.Add("S")
                 Cbo24.Items.Add("N")
-                ProgressivoaNAGRAFES()
+                ProgressivoAnagrafeS()
                 CaricaCAPS()
                 CaricaCITTAS()
                 CCIAAS()
@@ -555,7 +555,7 @@ Partial Public Class Form1
                 Cbo16.Items.Add("S")
                 Cbo16.Items.Add("N")
                 L24.Text = "P"
-                ProgressivoaNAGRAFEP()
+                ProgressivoAnagrafeP()
                 Dim dt As Date = DateTime.Now
                 OggiData = dt.ToShortDateString
                 M7.Text = OggiData

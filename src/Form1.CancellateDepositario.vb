@@ -21,7 +21,7 @@ Partial Public Class Form1
         Dim RispostaAggiornamento As String
 
         If L10.Text <> "" And Cmd2.Text = "Inserisci" Then
-            eRROREdUPLICAZIONECANCELLAZIONE()
+            ErroreDuplicazioneCancellazione()
         End If
         ' This check applies in every mode, including update and delete. GoTo 1 leaves through the
         ' label at the end of the Sub without touching the database.
@@ -269,7 +269,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabPage4_Enter(sender As System.Object, e As System.EventArgs) Handles TabPage4.Enter
-        Call eLENCOcANCELLATE()
+        Call ElencoCancellate()
     End Sub
 
     Private Sub C20_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles C20.CheckedChanged
@@ -528,7 +528,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RicercaSOGGETTOdepositario()
+    Private Sub RicercaSoggettoDepositario()
 
         L16.Text = ""
         Dim cmd As OleDbCommand
@@ -565,7 +565,7 @@ Partial Public Class Form1
         ' The lookup follows Cbo6: "P" searches ANAGRAFEP by COGNOME, and "S" searches ANAGRAFES
         ' by DENOMINAZIONE.
         If Cbo7.Text <> "" And (Cbo6.Text = "P" Or Cbo6.Text = "S") Then
-            Call RicercaSOGGETTOdepositario()
+            Call RicercaSoggettoDepositario()
 
         End If
 
@@ -739,7 +739,7 @@ Partial Public Class Form1
     ''' Any returned row counts as a duplicate. The Sub returns nothing, so the only signs of a
     ''' duplicate are the message and the emptied L16 and Cbo7.
     ''' </summary>
-    Private Sub eRROREdUPLICAZIONEDEPOSITARIO()
+    Private Sub ErroreDuplicazioneDepositario()
 
         Dim cmd As OleDbCommand
 

@@ -806,7 +806,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Puts the next ID for ANAGRAFEP in L23: the largest numeric ID plus one.
     ''' </summary>
-    Private Sub ProgressivoaNAGRAFEP()
+    Private Sub ProgressivoAnagrafeP()
         Dim objParametro As OleDbDataReader
         'oggetto che conterrà la query da eseguire
         Dim ObjComando As OleDbCommand

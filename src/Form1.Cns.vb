@@ -539,7 +539,7 @@ Partial Public Class Form1
 
         ' The duplicate check runs before the empty-field check on purpose. If the subject already
         ' has a card it clears L1 and Cbo1, and the empty-field test below then stops the insert.
-        If L1.Text <> "" And Cmd1.Text = "Inserisci" Then Call eRROREdUPLICAZIONEcARTA()
+        If L1.Text <> "" And Cmd1.Text = "Inserisci" Then Call ErroreDuplicazioneCarta()
 
 
         If L1.Text = "" Or Cbo1.Text = "" Or Cbo2.Text = "" Or Not M1.MaskCompleted Or Cbo3.Text = "" Then
@@ -639,7 +639,7 @@ Partial Public Class Form1
 
                 Call AggiornaDatagridview1()
                 con.Close()
-                Call InserisciPROGReliminato()
+                Call InserisciProgrEliminato()
             Else
             End If
         Else
@@ -676,7 +676,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub eRROREdUPLICAZIONEcARTA()
+    Private Sub ErroreDuplicazioneCarta()
         Dim CMD5 As System.Data.OleDb.OleDbCommand
         Dim CNN5 As System.Data.OleDb.OleDbConnection
         Dim DR5 As System.Data.OleDb.OleDbDataReader
@@ -704,7 +704,7 @@ Partial Public Class Form1
         CNN5.Close()
 
     End Sub
-    Private Sub eRROREdUPLICAZIONECANCELLAZIONE()
+    Private Sub ErroreDuplicazioneCancellazione()
         Dim CMD5 As System.Data.OleDb.OleDbCommand
         Dim CNN5 As System.Data.OleDb.OleDbConnection
         Dim DR5 As System.Data.OleDb.OleDbDataReader

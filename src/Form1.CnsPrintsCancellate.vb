@@ -106,7 +106,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Adds the number typed in Cbo3 to PROGRCARTA.
     ''' </summary>
-    Private Sub InserisciPROGReliminato()
+    Private Sub InserisciProgrEliminato()
 
         Dim conn As New OleDbConnection(ConnString)
         Dim dataSet As DataSet
@@ -398,7 +398,7 @@ Partial Public Class Form1
     ''' Builds the printable list of struck-off companies from CANCELLA with Report4, sorted by
     ''' name.
     ''' </summary>
-    Private Sub eLENCOcANCELLATE()
+    Private Sub ElencoCancellate()
         ReportViewer2.Visible = True
 
         Dim dbLocale As New OleDbConnection(ConnString)
@@ -423,7 +423,7 @@ Partial Public Class Form1
     Private Sub TabControl2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl2.Enter
         ' Enter fires each time focus moves into the tab control from outside, so the struck-off
         ' report is rebuilt on every entry.
-        eLENCOcANCELLATE()
+        ElencoCancellate()
     End Sub
 
     ''' <summary>

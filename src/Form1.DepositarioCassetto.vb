@@ -26,7 +26,7 @@ Partial Public Class Form1
         ' This runs only when L16 is filled and Cmd3 is in insert mode. The validation below still
         ' runs after the call returns.
         If L16.Text <> "" And Cmd3.Text = "Inserisci" Then
-            ERROREdUPLICAZIONEDEPOSITARIO()
+            ErroreDuplicazioneDepositario()
         End If
         ' L16, Cbo7 and M3 are required for every operation, including delete, even though delete
         ' uses only L17.
