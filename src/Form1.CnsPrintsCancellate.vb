@@ -179,9 +179,8 @@ Partial Public Class Form1
             adtLocale.Fill(dstLocale, "CARTA")
             'carica il report predefinito
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ' The path comes from the current working directory, not the executable's folder, so
-            ' Report2.rdlc must be there when this runs.
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Report2.rdlc"
+            ' The path comes from the executable's folder, where Report2.rdlc must be.
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath + "\Report2.rdlc"
             'pulisci la datasource
             ReportViewer1.LocalReport.DataSources.Clear()
             ' The name "DataSet1" must match the dataset declared in the .rdlc file. Fields are
@@ -211,7 +210,7 @@ Partial Public Class Form1
         adtLocale.Fill(dstLocale, "CARTA")
         'carica il report predefinito
         ReportViewer1.ProcessingMode = ProcessingMode.Local
-        ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Report1.rdlc"
+        ReportViewer1.LocalReport.ReportPath = Application.StartupPath + "\Report1.rdlc"
         'pulisci la datasource
         ReportViewer1.LocalReport.DataSources.Clear()
         ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dstLocale.Tables("CARTA")))
@@ -242,7 +241,7 @@ Partial Public Class Form1
             adtLocale.Fill(dstLocale, "CARTA")
             'carica il report predefinito
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Report2.rdlc"
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath + "\Report2.rdlc"
             'pulisci la datasource
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dstLocale.Tables("CARTA")))
@@ -285,7 +284,7 @@ Partial Public Class Form1
             adtLocale.Fill(dstLocale, "CARTA")
             'carica il report predefinito
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Report2.rdlc"
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath + "\Report2.rdlc"
             'pulisci la datasource
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dstLocale.Tables("CARTA")))
@@ -322,7 +321,7 @@ Partial Public Class Form1
             adtLocale.Fill(dstLocale, "CARTA")
             'carica il report predefinito
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Report2.rdlc"
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath + "\Report2.rdlc"
             'pulisci la datasource
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dstLocale.Tables("CARTA")))
@@ -361,7 +360,7 @@ Partial Public Class Form1
             adtLocale.Fill(dstLocale, "CARTA")
             'carica il report predefinito
             ReportViewer1.ProcessingMode = ProcessingMode.Local
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Report2.rdlc"
+            ReportViewer1.LocalReport.ReportPath = Application.StartupPath + "\Report2.rdlc"
             'pulisci la datasource
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dstLocale.Tables("CARTA")))
@@ -412,7 +411,7 @@ Partial Public Class Form1
         adtLocale.Fill(dstLocale, "CANCELLA")
         'carica il report predefinito
         ReportViewer2.ProcessingMode = ProcessingMode.Local
-        ReportViewer2.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Report4.rdlc"
+        ReportViewer2.LocalReport.ReportPath = Application.StartupPath + "\Report4.rdlc"
         'pulisci la datasource
         ReportViewer2.LocalReport.DataSources.Clear()
         ReportViewer2.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dstLocale.Tables("CANCELLA")))

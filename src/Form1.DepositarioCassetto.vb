@@ -181,9 +181,8 @@ Partial Public Class Form1
             ds = New DataSet("DataSet1")
             da.Fill(ds, "DEPOSITARIO")
             ReportViewer3.ProcessingMode = ProcessingMode.Local
-            ' The report file is resolved from the current working directory, not the executable
-            ' folder, so it must be present wherever the process is started from.
-            ReportViewer3.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report5.rdlc"
+            ' The report file is resolved from the executable's folder.
+            ReportViewer3.LocalReport.ReportPath = Application.StartupPath & "\Report5.rdlc"
             ReportViewer3.LocalReport.DataSources.Clear()
             ' "DataSet1" must match the dataset name defined inside the .rdlc file, or the report
             ' finds no data.
@@ -234,7 +233,7 @@ Partial Public Class Form1
             ds = New DataSet("DataSet1")
             da.Fill(ds, "DEPOSITARIO")
             ReportViewer3.ProcessingMode = ProcessingMode.Local
-            ReportViewer3.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report5.rdlc"
+            ReportViewer3.LocalReport.ReportPath = Application.StartupPath & "\Report5.rdlc"
             ReportViewer3.LocalReport.DataSources.Clear()
             ReportViewer3.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables("DEPOSITARIO")))
             ReportViewer3.DocumentMapCollapsed = True
@@ -358,7 +357,7 @@ Partial Public Class Form1
             ds = New DataSet("DataSet1")
             da.Fill(ds, "CASSETTOFISCALE")
             ReportViewer4.ProcessingMode = ProcessingMode.Local
-            ReportViewer4.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report6.rdlc"
+            ReportViewer4.LocalReport.ReportPath = Application.StartupPath & "\Report6.rdlc"
             ReportViewer4.LocalReport.DataSources.Clear()
             ReportViewer4.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables("CASSETTOFISCALE")))
             ReportViewer4.DocumentMapCollapsed = True
@@ -392,7 +391,7 @@ Partial Public Class Form1
             ds = New DataSet("DataSet1")
             da.Fill(ds, "CASSETTOFISCALE")
             ReportViewer4.ProcessingMode = ProcessingMode.Local
-            ReportViewer4.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report7.rdlc"
+            ReportViewer4.LocalReport.ReportPath = Application.StartupPath & "\Report7.rdlc"
             ReportViewer4.LocalReport.DataSources.Clear()
             ReportViewer4.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables("CASSETTOFISCALE")))
             ReportViewer4.DocumentMapCollapsed = True

@@ -124,7 +124,7 @@ Partial Public Class Form1
         ds = New DataSet("DataSet1")
         da.Fill(ds, Tabella)
         ReportViewer5.ProcessingMode = ProcessingMode.Local
-        ReportViewer5.LocalReport.ReportPath = Environment.CurrentDirectory & "\Report" & Tabella & ".rdlc"
+        ReportViewer5.LocalReport.ReportPath = Application.StartupPath & "\Report" & Tabella & ".rdlc"
         ReportViewer5.LocalReport.DataSources.Clear()
         ReportViewer5.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(Tabella)))
         ReportViewer5.DocumentMapCollapsed = True
