@@ -87,7 +87,6 @@ Partial Public Class Form1
                         cn.Close()
                     End Try
                     MessageBox.Show("IL SOGGETTO E' STATO INSERITO !", "Inserimento  CNS", MessageBoxButtons.OK, MessageBoxIcon.Question)
-                    cn.Close()
                     ' These calls come after cn.Close, so they run with this connection already
                     ' closed.
                     OperazioneAnagraficaP()
