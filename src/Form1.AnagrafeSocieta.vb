@@ -203,6 +203,7 @@ Partial Public Class Form1
                     Cbo21.Text = ""
                     Cbo22.Text = ""
                     Cbo23.Text = ""
+                    L26.Text = ""
 
                     Cbo24.Text = ""
 
@@ -271,8 +272,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DataGridView7_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView7.CellClick
-        ' Any failing line is skipped, for example a DBNull cell that cannot become a String. That
-        ' field then keeps the default set just before the reads.
+        ' Any failing line is skipped, for example a DBNull date cell that cannot become a String.
+        ' That field then keeps the default set just before the reads. Text cells add "", so a
+        ' DBNull one empties its field.
         On Error Resume Next
         CaricaCAPS()
         CaricaCITTAS()
@@ -292,34 +294,36 @@ Partial Public Class Form1
         oggidata2 = dt.ToShortDateString
         ' Preset as in DataGridView5_CellClick, so a row whose cell cannot be read leaves no
         ' cancellation date in M11 and today's date in M10 instead of the previous record's value.
+        ' L26 is not in the grid: setting Cbo22 below looks it up again from the representative.
         M11.Text = "00/00/0000"
         M8.Text = "00/00/0000"
         M9.Text = "00/00/0000"
         M10.Text = oggidata2
+        L26.Text = ""
         row = DataGridView7.CurrentRow.Index
-        L25.Text = DataGridView7(0, row).Value
-        T7.Text = DataGridView7(1, row).Value
-        T8.Text = DataGridView7(2, row).Value
-        Cbo17.Text = DataGridView7(3, row).Value
-        Cbo18.Text = DataGridView7(4, row).Value
-        Cbo19.Text = DataGridView7(5, row).Value
-        T9.Text = DataGridView7(6, row).Value
-        T10.Text = DataGridView7(7, row).Value
+        L25.Text = DataGridView7(0, row).Value & ""
+        T7.Text = DataGridView7(1, row).Value & ""
+        T8.Text = DataGridView7(2, row).Value & ""
+        Cbo17.Text = DataGridView7(3, row).Value & ""
+        Cbo18.Text = DataGridView7(4, row).Value & ""
+        Cbo19.Text = DataGridView7(5, row).Value & ""
+        T9.Text = DataGridView7(6, row).Value & ""
+        T10.Text = DataGridView7(7, row).Value & ""
         M8.Text = DataGridView7(8, row).Value
-        Cbo20.Text = DataGridView7(9, row).Value
+        Cbo20.Text = DataGridView7(9, row).Value & ""
 
-        T11.Text = DataGridView7(10, row).Value
-        T12.Text = DataGridView7(11, row).Value
-        Cbo21.Text = DataGridView7(12, row).Value
-        Cbo22.Text = DataGridView7(13, row).Value
-        Cbo23.Text = DataGridView7(14, row).Value
+        T11.Text = DataGridView7(10, row).Value & ""
+        T12.Text = DataGridView7(11, row).Value & ""
+        Cbo21.Text = DataGridView7(12, row).Value & ""
+        Cbo22.Text = DataGridView7(13, row).Value & ""
+        Cbo23.Text = DataGridView7(14, row).Value & ""
 
         M9.Text = DataGridView7(15, row).Value
-        Cbo24.Text = DataGridView7(16, row).Value
+        Cbo24.Text = DataGridView7(16, row).Value & ""
 
         M11.Text = DataGridView7(17, row).Value
 
-        T13.Text = DataGridView7(18, row).Value
+        T13.Text = DataGridView7(18, row).Value & ""
         M10.Text = DataGridView7(19, row).Value
 
         Panel6.Visible = True

@@ -109,7 +109,7 @@ Public Class Form1RegistryTests
 
     <Fact>
     Public Sub ModifyACompany()
-        Using f = OpenForm1()
+        Using f = OpenForm1("UPDATE ANAGRAFES SET Partita = NULL, Rappresentante = NULL, ID_Pers = NULL WHERE ID = 2")
             Mode(f, f.C39, "S")
             ClickCell(f.DataGridView5, 1, 0)
             Assert.Equal("ALFA SRL", f.T7.Text)
@@ -122,6 +122,20 @@ Public Class Form1RegistryTests
             ClickCell(f.DataGridView7, 1, 0)
             Assert.Equal("00/00/0000", f.M11.Text)
             Assert.Equal(Today, f.M10.Text)
+            Assert.Equal("1", f.L26.Text)
+            ' BETA, with no VAT number and no representative, stays in DataGridView7 while ALFA is
+            ' picked; a click on it then must not keep ALFA's values.
+            For Each row In {1, 0}
+                f.C39.Checked = False
+                f.C39.Checked = True
+                Pick(f.Cbo10, "S")
+                ClickCell(f.DataGridView5, 1, row)
+                If row = 1 Then Answer(DialogResult.Yes, DialogResult.OK) : f.Cmd6.PerformClick()
+            Next
+            ClickCell(f.DataGridView7, 1, 0)
+            Answer(DialogResult.Yes, DialogResult.OK)
+            f.Cmd6.PerformClick()
+            Assert.Equal({"BETA SPA||"}, Rows("SELECT Denominazione, Partita, ID_Pers FROM ANAGRAFES WHERE ID = 2"))
         End Using
     End Sub
 
